@@ -1,0 +1,54 @@
+Partial Class mainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents aptNoTextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents divertNoTextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents teleNoTextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents IDTextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents callSetupVScrollBar As System.Windows.Forms.VScrollBar
+    Friend WithEvents teleNoLabel As System.Windows.Forms.Label
+    Friend WithEvents IDLabel As System.Windows.Forms.Label
+    Friend WithEvents accessCodeLabel As System.Windows.Forms.Label
+    Friend WithEvents nameLabel As System.Windows.Forms.Label
+    Friend WithEvents aptNoLabel As System.Windows.Forms.Label
+    Friend WithEvents divertNoLabel As System.Windows.Forms.Label
+    Friend WithEvents openNameLabel As System.Windows.Forms.Label
+    Friend WithEvents openTeleNoLabel As System.Windows.Forms.Label
+    Friend WithEvents openIDLabel As System.Windows.Forms.Label
+    Friend WithEvents openNameTextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents openTeleNoTextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents openIDTextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents openNameTextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents openTeleNoTextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents openIDTextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents openNameTextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents openTeleNoTextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents openIDTextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents openNameTextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents openTeleNoTextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents openIDTextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents openNameTextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents openTeleNoTextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents openIDTextBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents openNameTextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents openTeleNoTextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents openIDTextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents openNameTextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents openTeleNoTextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents openIDTextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents openNameTextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents openTeleNoTextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents openIDTextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents openNameTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents openTeleNoTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents openIDTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents openNameTextBox0 As System.Windows.Forms.TextBox
+    Friend WithEvents openTeleNoTextBox0 As System.Windows.Forms.TextBox
+    Friend WithEvents openIDTextBox0 As System.Windows.Forms.TextBox
+    Friend WithEvents dialToOpenVScrollBar As System.Windows.Forms.VScrollBar
+    Friend WithEvents FToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CallSetupToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DialToOpenListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LogToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents datOpenFileDialog As System.Windows.Forms.OpenFileDialog
+End Class
