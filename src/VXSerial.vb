@@ -119,6 +119,8 @@ Public Class VXSerial
                 Case "ResetReceive"
                     mainForm.VXSerialPort.ReceivedBytesThreshold = 1
             End Select
+        Catch ex As NotImplementedException
+            ' Mono's SerialPort has no receive threshold (nor DataReceived events): the link stays up.
         Catch ex As Exception
             OnlineStatus = False
         End Try

@@ -1,0 +1,127 @@
+Imports System.Collections.Concurrent
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs test code on one long-lived UI thread, where the program's main form (its default
+''' instance, as the program itself creates it) lives.
+''' </summary>
+Public NotInheritable Class Ui
+    Private Shared ReadOnly Work As New BlockingCollection(Of Action)
+    Private Shared ReadOnly Worker As Thread = StartWorker()
+
+    Private Shared Function StartWorker() As Thread
+        Dim Runner As New Thread(Sub()
+                                   For Each Job As Action In Work.GetConsumingEnumerable()
+                                       Job()
+                                   Next
+                               End Sub)
+        Runner.IsBackground = True
+        Runner.SetApartmentState(ApartmentState.STA)
+        Runner.Start()
+        Return Runner
+    End Function
+
+    Public Shared Sub Run(ByVal Job As Action)
+        Dim Failure As Exception = Nothing
+        Using Done As New ManualResetEventSlim()
+            Work.Add(Sub()
+                         Try
+                             Job()
+                         Catch ex As Exception
+                             Failure = ex
+                         Finally
+                             Done.Set()
+                         End Try
+                     End Sub)
+            Done.Wait()
+        End Using
+        If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
+    End Sub
+
+    ''' <summary>The main form, created and shown the first time, with a fresh settings file.</summary>
+    Public Shared ReadOnly Property Form As ElleRa.mainForm
+        Get
+            Static Shown As Boolean
+            If Not Shown Then
+                If IO.File.Exists(SettingsFile) Then IO.File.Delete(SettingsFile)
+                ElleRa.My.MyProject.Forms.mainForm.Show()
+                Shown = True
+            End If
+            Return ElleRa.My.MyProject.Forms.mainForm
+        End Get
+    End Property
+
+    Public Shared ReadOnly Property SettingsFile As String
+        Get
+            Return IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData), "VIDEXGSM", "ZENNONIASettings.dat")
+        End Get
+    End Property
+
+    ''' <summary>A private field of the main form, such as its data list fVXDatFiles.</summary>
+    Public Shared Function Hidden(Of T)(ByVal Name As String) As T
+        Return CType(GetType(ElleRa.mainForm).GetField(Name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Form), T)
+    End Function
+
+    ''' <summary>Raises a control's event the way Windows Forms does (OnLeave, OnKeyDown, OnScroll, OnClick...).</summary>
+    Public Shared Sub Raise(ByVal Target As Object, ByVal Method As String, ByVal Args As EventArgs)
+        Target.GetType().GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {Args.GetType()}, Nothing).Invoke(Target, New Object() {Args})
+    End Sub
+
+    Public Shared Sub Wait(ByVal Milliseconds As Integer, ByVal Until As Func(Of Boolean))
+        Dim Deadline As Date = Now.AddMilliseconds(Milliseconds)
+        Do Until Until() OrElse Now > Deadline
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
+    End Sub
+End Class
+
+''' <summary>
+''' While in use, answers every modal box the program opens (message boxes, PanelTypeDialog,
+''' VXPrint) with the given choice, after keeping its text and letting the test look at it.
+''' </summary>
+Public NotInheritable Class Dialogs
+    Implements IDisposable
+
+    Public ReadOnly Texts As New List(Of String)
+    Private ReadOnly Clock As New System.Windows.Forms.Timer With {.Interval = 300}
+    Private ReadOnly Choice As DialogResult
+    Private ReadOnly Inspect As Action(Of Form)
+
+    Public Sub New(Optional ByVal Choice As DialogResult = DialogResult.OK, Optional ByVal Inspect As Action(Of Form) = Nothing)
+        Me.Choice = Choice
+        Me.Inspect = Inspect
+        AddHandler Clock.Tick, AddressOf Answer
+        Clock.Start()
+    End Sub
+
+    Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
+        For Each Box As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not Box.Modal Then Continue For
+            Clock.Stop()
+            Texts.Add(String.Join(" ", From Found In Box.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+                                       Where Found.FieldType Is GetType(String) Select CStr(Found.GetValue(Box))))
+            If Inspect IsNot Nothing Then Inspect(Box)
+            If TypeOf Box Is ElleRa.PanelTypeDialog Then
+                Dim TypeBox As ElleRa.PanelTypeDialog = CType(Box, ElleRa.PanelTypeDialog)
+                Select Case Choice
+                    Case DialogResult.Yes : TypeBox.OK_Button.PerformClick()
+                    Case DialogResult.No : TypeBox.Cancel_Button.PerformClick()
+                    Case Else : TypeBox.BuFun104.PerformClick()
+                End Select
+            Else
+                Box.DialogResult = Choice
+                Box.Close()
+            End If
+            Clock.Start()
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Clock.Stop()
+        Clock.Dispose()
+    End Sub
+End Class
