@@ -427,7 +427,8 @@ Public Class VXPrint
                         End If
                     Next
                 Else
-
+                    ' A new pass: the dial-to-open table comes after this layout's buttons.
+                    DTONext = False
                     Dim TimeBand1 As Integer = e.MarginBounds.Left + 10
                     Dim SP2TimeBand2 As Integer = (e.MarginBounds.Right - e.MarginBounds.Left) \ 2 + e.MarginBounds.Left + 10
                     Dim QuarterSizeScreen As Integer = (e.MarginBounds.Right - e.MarginBounds.Left) \ 4 + e.MarginBounds.Left
@@ -885,6 +886,8 @@ Public Class VXPrint
             aPrintDocument.PrinterSettings.Collate = APrintDialog.PrinterSettings.Collate
             ' Print() runs PrintPage for each page before returning. Any exception it raises is
             ' dropped, and the state below is reset either way.
+            ' Mono's preview leaves its own controller on the document, which would preview again.
+            aPrintDocument.PrintController = New PrintControllerWithStatusDialog(New StandardPrintController())
             Try
                 aPrintDocument.Print()
             Catch ex As Exception

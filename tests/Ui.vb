@@ -70,6 +70,14 @@ Public NotInheritable Class Ui
         Target.GetType().GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {Args.GetType()}, Nothing).Invoke(Target, New Object() {Args})
     End Sub
 
+    ''' <summary>File > New with unsaved edits dropped; off line the panel type is answered with Choice (Yes VX2, No VX1, OK VX3).</summary>
+    Public Shared Sub NewList(ByVal Choice As DialogResult)
+        Hidden(Of ElleRa.VXdatFiles)("fVXDatFiles").FlagSaveRequired = False
+        Using New Dialogs(Choice)
+            Form.NewMenuItem.PerformClick()
+        End Using
+    End Sub
+
     Public Shared Sub Wait(ByVal Milliseconds As Integer, ByVal Until As Func(Of Boolean))
         Dim Deadline As Date = Now.AddMilliseconds(Milliseconds)
         Do Until Until() OrElse Now > Deadline
@@ -87,6 +95,7 @@ Public NotInheritable Class Dialogs
     Implements IDisposable
 
     Public ReadOnly Texts As New List(Of String)
+    Private ReadOnly Handled As New HashSet(Of Form)
     Private ReadOnly Clock As New System.Windows.Forms.Timer With {.Interval = 300}
     Private ReadOnly Choice As DialogResult
     Private ReadOnly Inspect As Action(Of Form)
@@ -100,11 +109,17 @@ Public NotInheritable Class Dialogs
 
     Private Sub Answer(ByVal sender As Object, ByVal e As EventArgs)
         For Each Box As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not Box.Modal Then Continue For
-            Clock.Stop()
+            If Not Box.Modal OrElse Not Handled.Add(Box) Then Continue For
             Texts.Add(String.Join(" ", From Found In Box.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
                                        Where Found.FieldType Is GetType(String) Select CStr(Found.GetValue(Box))))
-            If Inspect IsNot Nothing Then Inspect(Box)
+            If Inspect IsNot Nothing Then
+                ' A timer does not tick again inside its own Tick, so a second one answers the
+                ' boxes that the inspection opens.
+                Using Nested As New Dialogs(Choice)
+                    Inspect(Box)
+                    Texts.AddRange(Nested.Texts)
+                End Using
+            End If
             If TypeOf Box Is ElleRa.PanelTypeDialog Then
                 Dim TypeBox As ElleRa.PanelTypeDialog = CType(Box, ElleRa.PanelTypeDialog)
                 Select Case Choice
@@ -116,7 +131,6 @@ Public NotInheritable Class Dialogs
                 Box.DialogResult = Choice
                 Box.Close()
             End If
-            Clock.Start()
         Next
     End Sub
 
