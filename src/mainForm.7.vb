@@ -168,6 +168,12 @@ Partial Public Class mainForm
             IDLabel.Text = RM.GetString("Button", culture)
         End If
         callSetupVScrollBar.Value = callSetupVScrollBar.Minimum
+        ' The bar sits right of the last column shown.
+        If Digital Then
+            callSetupVScrollBar.Left = TBNumericUpdown(0).Right + 6
+        Else
+            callSetupVScrollBar.Left = DivertNoTextBox(0).Right + 4
+        End If
 
         For y As Integer = 0 To 9
             AptNoTextBox(y).Visible = Digital
