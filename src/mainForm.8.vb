@@ -340,13 +340,23 @@ Partial Public Class mainForm
         updatedatList()
         DisableButtons()
         fVXSerial.SetSerialPort("LocalReceive")
-        If Settings AndAlso Not UploadSettings() Then
-            Failed = "UploadingFailed"
-        ElseIf Calls AndAlso Not UploadCalls(FirstID, LastID) Then
-            Failed = If(fVXSerial.DeviceType = "VX2", "UploadingAPTFailed", "UploadingCallFailed")
-        ElseIf DTOs AndAlso fVXSerial.DeviceType <> "VX2" AndAlso Not UploadDTOs() Then
-            Failed = "UploadDTOFailed"
-        End If
+        ' A port that has gone away throws from the serial helpers: that fails the part too.
+        Dim Part As String = "UploadingFailed"
+        Try
+            If Settings AndAlso Not UploadSettings() Then
+                Failed = Part
+            Else
+                Part = If(fVXSerial.DeviceType = "VX2", "UploadingAPTFailed", "UploadingCallFailed")
+                If Calls AndAlso Not UploadCalls(FirstID, LastID) Then
+                    Failed = Part
+                Else
+                    Part = "UploadDTOFailed"
+                    If DTOs AndAlso fVXSerial.DeviceType <> "VX2" AndAlso Not UploadDTOs() Then Failed = Part
+                End If
+            End If
+        Catch ex As Exception
+            Failed = Part
+        End Try
         fVXSerial.SetSerialPort("ResetReceive")
         ToolStripProgressBar1.Value = 0
         EnableButtons()
@@ -378,6 +388,8 @@ Partial Public Class mainForm
             End If
         Catch ex As System.IO.InvalidDataException
             Failed = "DownloadError"
+        Catch ex As Exception
+            Failed = "UnableToDownload"
         End Try
         fVXSerial.SetSerialPort("ResetReceive")
         ToolStripProgressBar1.Value = 0
