@@ -327,11 +327,11 @@ Partial Public Class mainForm
     ''' Uploads what the flags name. The panel's receive events are held back (LocalReceive) so
     ''' that WaitForAck reads each acknowledgement itself.
     ''' </summary>
-    Private Sub Upload(ByVal Settings As Boolean, ByVal Calls As Boolean, ByVal DTOs As Boolean, Optional ByVal FirstID As Integer = -1, Optional ByVal LastID As Integer = -1)
+    Private Function Upload(ByVal Settings As Boolean, ByVal Calls As Boolean, ByVal DTOs As Boolean, Optional ByVal FirstID As Integer = -1, Optional ByVal LastID As Integer = -1) As Boolean
         Dim Failed As String = ""
         If Not fVXSerial.OnlineStatus Then
             MessageBox.Show(RM.GetString("GoOnline", culture))
-            Exit Sub
+            Return False
         End If
         If FirstID < 0 Then
             FirstID = callSetupVScrollBar.Minimum
@@ -366,7 +366,8 @@ Partial Public Class mainForm
             infoToolStripStatusLabel.Text = RM.GetString(Failed, culture)
             MessageBox.Show(RM.GetString(Failed, culture))
         End If
-    End Sub
+        Return Failed = ""
+    End Function
 
     Private Sub Download(ByVal Settings As Boolean, ByVal Calls As Boolean, ByVal DTOs As Boolean, Optional ByVal FirstID As Integer = -1, Optional ByVal LastID As Integer = -1)
         Dim Failed As String = ""
@@ -428,8 +429,7 @@ Partial Public Class mainForm
         If bRetrieveOnly Then
             Download(False, True, False, FirstID, LastID)
         ElseIf bUploadAndReset Or bUploadButKeepRemote Then
-            Upload(False, True, False, FirstID, LastID)
-            If bUploadAndReset AndAlso fVXSerial.OnlineStatus AndAlso infoToolStripStatusLabel.Text = RM.GetString("UploadComplete", culture) Then
+            If Upload(False, True, False, FirstID, LastID) AndAlso bUploadAndReset Then
                 fVXSerial.SetSerialPort("LocalReceive")
                 Send20BytesWithHeader("X")
                 If Not fVXSerial.WaitForAck() Then MessageBox.Show(RM.GetString("PanelNoResponse", culture))

@@ -2,6 +2,7 @@ Public Class StartTests
     <Fact>
     Public Sub MainFormStartsWithNewSettingsFileDefaultsAndEnglishLabels()
         Ui.Run(Sub()
+                   Ui.Restart()
                    Dim Form As ElleRa.mainForm = Ui.Form
                    Assert.Equal("EN", IO.File.ReadAllLines(Ui.SettingsFile)(0))
                    Dim List As ElleRa.VXdatFiles = Ui.Hidden(Of ElleRa.VXdatFiles)("fVXDatFiles")

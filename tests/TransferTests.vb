@@ -12,7 +12,7 @@ Public Class TransferTests
     End Sub
 
     Private Shared Sub TypeData(ByVal Form As ElleRa.mainForm)
-        Ui.NewList(DialogResult.No)
+        Ui.NewList(DialogResult.None)
         Form.callTimeNumericUpDown.Value = 60
         Form.masterNumberTextBox.Text = "00441234567"
         Form.balanceCheckTextBox.Text = "*100#"
@@ -47,7 +47,7 @@ Public Class TransferTests
                        TypeData(Form)
                        Form.UploadAllMenuItem.PerformClick()
                        Assert.Equal("Upload complete", Form.infoToolStripStatusLabel.Text)
-                       Ui.NewList(DialogResult.No)
+                       Ui.NewList(DialogResult.None)
                        Form.DownloadSettingsMenuItem.PerformClick()
                        Form.DownloadCallsMenuItem1.PerformClick()
                        Form.DownloadDialToOpensMenuItem.PerformClick()
@@ -68,7 +68,7 @@ Public Class TransferTests
                        Form.UploadCallsMenuItem.PerformClick()
                        Form.UploadDialToOpenMenuItem.PerformClick()
                        Assert.Equal("Upload complete", Form.infoToolStripStatusLabel.Text)
-                       Ui.NewList(DialogResult.No)
+                       Ui.NewList(DialogResult.None)
                        Form.DownloadAllMenuItem.PerformClick()
                        Assert.Equal("Download complete", Form.infoToolStripStatusLabel.Text)
                        AssertData(Form)
@@ -80,9 +80,9 @@ Public Class TransferTests
     Public Sub UploadCallInRangeSendsOnlyThoseApartmentsAndRestartsThePanel()
         Ui.Run(Sub()
                    Dim Form As ElleRa.mainForm = Ui.Form
-                   Using New PanelStandIn("VX2")
+                   Using Panel As New PanelStandIn("VX2")
                        Detect()
-                       Ui.NewList(DialogResult.No)
+                       Ui.NewList(DialogResult.None)
                        Form.teleNoTextBox0.Text = "0100"
                        For Row As Integer = 1 To 3
                            Form.teleNoTextBox0.Parent.Controls("teleNoTextBox" & Row).Text = "020" & Row
@@ -100,8 +100,12 @@ Public Class TransferTests
                        Form.ToolStripComboBoxTooRange.SelectedItem = "1"
                        Form.StartToolStripMenuItem.PerformClick()
                        Assert.Equal("Upload complete", Form.infoToolStripStatusLabel.Text)
+                       ' Apartments 1 to 3, 64 bytes each from 1024 + 16 * 64, then the restart.
+                       Ui.Wait(2000, Function() Panel.Frames.Last().StartsWith("X"))
+                       Dim Sent As List(Of String) = Panel.Frames.SkipWhile(Function(Frame) Not Frame.StartsWith("W")).ToList()
+                       Assert.Equal(Enumerable.Range(0, 12).Select(Function(Chunk) "W " & (17 * 64 + Chunk * 16)).Concat({"X 49344"}), Sent)
 
-                       Ui.NewList(DialogResult.No)
+                       Ui.NewList(DialogResult.None)
                        GetType(ElleRa.mainForm).GetMethod("UploadWhat", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Form, New Object() {True, False, False})
                        Assert.Equal("Download complete", Form.infoToolStripStatusLabel.Text)
                        Assert.Equal("", Form.teleNoTextBox0.Text)

@@ -41,10 +41,17 @@ Public NotInheritable Class Ui
         If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
     End Sub
 
+    Private Shared Shown As Boolean
+
+    ''' <summary>Closes the main form, so that the next use starts the program anew.</summary>
+    Public Shared Sub Restart()
+        If Shown Then ElleRa.My.MyProject.Forms.mainForm = Nothing
+        Shown = False
+    End Sub
+
     ''' <summary>The main form, created and shown the first time, with a fresh settings file.</summary>
     Public Shared ReadOnly Property Form As ElleRa.mainForm
         Get
-            Static Shown As Boolean
             If Not Shown Then
                 If IO.File.Exists(SettingsFile) Then IO.File.Delete(SettingsFile)
                 ElleRa.My.MyProject.Forms.mainForm.Show()
@@ -70,8 +77,13 @@ Public NotInheritable Class Ui
         Target.GetType().GetMethod(Method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, New Type() {Args.GetType()}, Nothing).Invoke(Target, New Object() {Args})
     End Sub
 
-    ''' <summary>File > New with unsaved edits dropped; off line the panel type is answered with Choice (Yes VX2, No VX1, OK VX3).</summary>
+    ''' <summary>
+    ''' File > New with unsaved edits dropped. With a Choice the panel is taken off line first
+    ''' (Refresh List) and the panel type is answered with it (Yes VX2, No VX1, OK VX3); with None
+    ''' the link and panel type stay.
+    ''' </summary>
     Public Shared Sub NewList(ByVal Choice As DialogResult)
+        If Choice <> DialogResult.None Then Form.commRefreshButton.PerformClick()
         Hidden(Of ElleRa.VXdatFiles)("fVXDatFiles").FlagSaveRequired = False
         Using New Dialogs(Choice)
             Form.NewMenuItem.PerformClick()
