@@ -55,22 +55,29 @@ Public Class VXPrint
         DTONext = False
         ' The code is compared after trimming. Anything other than EN, IT or ES falls back to the
         ' current culture. All printed strings come from the LangRes resources in this culture.
-        Select Case Trim(fVXSettings(0))
-            Case "EN"
-                culture = System.Globalization.CultureInfo.CreateSpecificCulture("en-GB")
-            Case "IT"
-                culture = System.Globalization.CultureInfo.CreateSpecificCulture("it-IT")
-            Case "ES"
-                culture = System.Globalization.CultureInfo.CreateSpecificCulture("es-CO")
-            Case Else
-                culture = System.Globalization.CultureInfo.CurrentCulture
-        End Select
+        culture = LanguageCulture(fVXSettings(0))
         RM = New System.Resources.ResourceManager("ElleRa.LangRes", MyClass.GetType().Assembly)
         aPrintDocument.DocumentName = "FENMENEX GSM"
         'set the page numberassociated with the apartment data array
         TempAptIndex = 0
     End Sub
 
+
+    ''' <summary>
+    ''' The culture of a settings-file language code; the main form labels itself with it too.
+    ''' </summary>
+    Friend Shared Function LanguageCulture(ByVal LanguageCode As String) As System.Globalization.CultureInfo
+        Select Case Trim(LanguageCode)
+            Case "EN"
+                Return System.Globalization.CultureInfo.CreateSpecificCulture("en-GB")
+            Case "IT"
+                Return System.Globalization.CultureInfo.CreateSpecificCulture("it-IT")
+            Case "ES"
+                Return System.Globalization.CultureInfo.CreateSpecificCulture("es-CO")
+            Case Else
+                Return System.Globalization.CultureInfo.CurrentCulture
+        End Select
+    End Function
 
     ''' <summary>
     ''' Sets the zoom to 1 to match the "100%" the zoom box shows at start, replacing the designer's

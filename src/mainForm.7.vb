@@ -220,16 +220,7 @@ Partial Public Class mainForm
     ''' reads it) and labels the window with the LangRes strings of that culture.
     ''' </summary>
     Friend Sub adjustCulture()
-        Select Case Trim(fVXSettings(0))
-            Case "EN"
-                culture = System.Globalization.CultureInfo.CreateSpecificCulture("en-GB")
-            Case "IT"
-                culture = System.Globalization.CultureInfo.CreateSpecificCulture("it-IT")
-            Case "ES"
-                culture = System.Globalization.CultureInfo.CreateSpecificCulture("es-CO")
-            Case Else
-                culture = System.Globalization.CultureInfo.CurrentCulture
-        End Select
+        culture = VXPrint.LanguageCulture(fVXSettings(0))
         RM = New System.Resources.ResourceManager("ElleRa.LangRes", GetType(mainForm).Assembly)
 
         Dim Labels As New Dictionary(Of Object, String) From {

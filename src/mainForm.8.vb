@@ -70,23 +70,22 @@ Partial Public Class mainForm
     End Sub
 
     Private Sub DisableButtons()
-        BalanceButton.Enabled = False
-        firmwareButton.Enabled = False
-        SigButton.Enabled = False
-        commDetectButton.Enabled = False
-        commRefreshButton.Enabled = False
-        DataMenuItem.Enabled = False
-        PhoneDisabled = True
+        SetButtons(False)
     End Sub
 
     Private Sub EnableButtons()
-        BalanceButton.Enabled = True
-        firmwareButton.Enabled = True
-        SigButton.Enabled = True
-        commDetectButton.Enabled = True
-        commRefreshButton.Enabled = True
-        DataMenuItem.Enabled = True
-        PhoneDisabled = False
+        SetButtons(True)
+    End Sub
+
+    ' The link and data commands, and the phone keys, are off while a request or transfer runs.
+    Private Sub SetButtons(ByVal Enabled As Boolean)
+        BalanceButton.Enabled = Enabled
+        firmwareButton.Enabled = Enabled
+        SigButton.Enabled = Enabled
+        commDetectButton.Enabled = Enabled
+        commRefreshButton.Enabled = Enabled
+        DataMenuItem.Enabled = Enabled
+        PhoneDisabled = Not Enabled
     End Sub
 
     ' Fills the port list; reading portsList also takes the panel off line.
@@ -324,44 +323,24 @@ Partial Public Class mainForm
     End Function
 
     ''' <summary>
-    ''' Uploads what the flags name. The panel's receive events are held back (LocalReceive) so
-    ''' that WaitForAck reads each acknowledgement itself.
+    ''' Runs an upload or download: Work returns the LangRes name of its failure, or "". The
+    ''' panel's receive events are held back (LocalReceive) meanwhile, so that WaitForAck and
+    ''' ReadMemory read each reply themselves.
     ''' </summary>
-    Private Function Upload(ByVal Settings As Boolean, ByVal Calls As Boolean, ByVal DTOs As Boolean, Optional ByVal FirstID As Integer = -1, Optional ByVal LastID As Integer = -1) As Boolean
-        Dim Failed As String = ""
+    Private Function Transfer(ByVal Work As Func(Of String), ByVal CompleteText As String) As Boolean
         If Not fVXSerial.OnlineStatus Then
             MessageBox.Show(RM.GetString("GoOnline", culture))
             Return False
         End If
-        If FirstID < 0 Then
-            FirstID = callSetupVScrollBar.Minimum
-            LastID = callSetupVScrollBar.Maximum
-        End If
         updatedatList()
         DisableButtons()
         fVXSerial.SetSerialPort("LocalReceive")
-        ' A port that has gone away throws from the serial helpers: that fails the part too.
-        Dim Part As String = "UploadingFailed"
-        Try
-            If Settings AndAlso Not UploadSettings() Then
-                Failed = Part
-            Else
-                Part = If(fVXSerial.DeviceType = "VX2", "UploadingAPTFailed", "UploadingCallFailed")
-                If Calls AndAlso Not UploadCalls(FirstID, LastID) Then
-                    Failed = Part
-                Else
-                    Part = "UploadDTOFailed"
-                    If DTOs AndAlso fVXSerial.DeviceType <> "VX2" AndAlso Not UploadDTOs() Then Failed = Part
-                End If
-            End If
-        Catch ex As Exception
-            Failed = Part
-        End Try
+        Dim Failed As String = Work()
         fVXSerial.SetSerialPort("ResetReceive")
         ToolStripProgressBar1.Value = 0
         EnableButtons()
         If Failed = "" Then
-            infoToolStripStatusLabel.Text = RM.GetString("UploadComplete", culture)
+            infoToolStripStatusLabel.Text = RM.GetString(CompleteText, culture)
         Else
             infoToolStripStatusLabel.Text = RM.GetString(Failed, culture)
             MessageBox.Show(RM.GetString(Failed, culture))
@@ -369,40 +348,49 @@ Partial Public Class mainForm
         Return Failed = ""
     End Function
 
-    Private Sub Download(ByVal Settings As Boolean, ByVal Calls As Boolean, ByVal DTOs As Boolean, Optional ByVal FirstID As Integer = -1, Optional ByVal LastID As Integer = -1)
-        Dim Failed As String = ""
-        If Not fVXSerial.OnlineStatus Then
-            MessageBox.Show(RM.GetString("GoOnline", culture))
-            Exit Sub
-        End If
+    ' Uploads what the flags name: the calls from FirstID to LastID, all of them by default.
+    Private Function Upload(ByVal Settings As Boolean, ByVal Calls As Boolean, ByVal DTOs As Boolean, Optional ByVal FirstID As Integer = -1, Optional ByVal LastID As Integer = -1) As Boolean
         If FirstID < 0 Then
             FirstID = callSetupVScrollBar.Minimum
             LastID = callSetupVScrollBar.Maximum
         End If
-        updatedatList()
-        DisableButtons()
-        fVXSerial.SetSerialPort("LocalReceive")
-        Try
-            If (Settings AndAlso Not DownloadSettings()) OrElse (Calls AndAlso Not DownloadCalls(FirstID, LastID)) OrElse
-               (DTOs AndAlso fVXSerial.DeviceType <> "VX2" AndAlso Not DownloadDTOs()) Then
-                Failed = "UnableToDownload"
-            End If
-        Catch ex As System.IO.InvalidDataException
-            Failed = "DownloadError"
-        Catch ex As Exception
-            Failed = "UnableToDownload"
-        End Try
-        fVXSerial.SetSerialPort("ResetReceive")
-        ToolStripProgressBar1.Value = 0
-        EnableButtons()
-        fVXDatFiles.FlagSaveRequired = True
-        updateView()
-        If Failed = "" Then
-            infoToolStripStatusLabel.Text = RM.GetString("DownloadComplete", culture)
-        Else
-            infoToolStripStatusLabel.Text = RM.GetString(Failed, culture)
-            MessageBox.Show(RM.GetString(Failed, culture))
+        Return Transfer(Function()
+                            ' A port that has gone away throws from the serial helpers: that fails the part too.
+                            Dim Part As String = "UploadingFailed"
+                            Try
+                                If Settings AndAlso Not UploadSettings() Then Return Part
+                                Part = If(fVXSerial.DeviceType = "VX2", "UploadingAPTFailed", "UploadingCallFailed")
+                                If Calls AndAlso Not UploadCalls(FirstID, LastID) Then Return Part
+                                Part = "UploadDTOFailed"
+                                If DTOs AndAlso fVXSerial.DeviceType <> "VX2" AndAlso Not UploadDTOs() Then Return Part
+                            Catch ex As Exception
+                                Return Part
+                            End Try
+                            Return ""
+                        End Function, "UploadComplete")
+    End Function
+
+    Private Sub Download(ByVal Settings As Boolean, ByVal Calls As Boolean, ByVal DTOs As Boolean, Optional ByVal FirstID As Integer = -1, Optional ByVal LastID As Integer = -1)
+        If FirstID < 0 Then
+            FirstID = callSetupVScrollBar.Minimum
+            LastID = callSetupVScrollBar.Maximum
         End If
+        Transfer(Function()
+                     Dim Failed As String = ""
+                     Try
+                         If (Settings AndAlso Not DownloadSettings()) OrElse (Calls AndAlso Not DownloadCalls(FirstID, LastID)) OrElse
+                            (DTOs AndAlso fVXSerial.DeviceType <> "VX2" AndAlso Not DownloadDTOs()) Then
+                             Failed = "UnableToDownload"
+                         End If
+                     Catch ex As System.IO.InvalidDataException
+                         Failed = "DownloadError"
+                     Catch ex As Exception
+                         Failed = "UnableToDownload"
+                     End Try
+                     fVXDatFiles.FlagSaveRequired = True
+                     updateView()
+                     Return Failed
+                 End Function, "DownloadComplete")
     End Sub
 
     ''' <summary>
