@@ -189,6 +189,8 @@ Partial Public Class mainForm
         TBLabel.Visible = Digital
 
         If Digital Then
+            ' Mono leaves the tab control past its last page when the selected page goes while a box on it has the focus.
+            If TabControl1.SelectedTab Is dialToOpenTabPage Then TabControl1.SelectedTab = callSetupTabPage
             TabControl1.TabPages.Remove(dialToOpenTabPage)
         ElseIf Not TabControl1.TabPages.Contains(dialToOpenTabPage) Then
             TabControl1.TabPages.Add(dialToOpenTabPage)

@@ -146,6 +146,25 @@ Public Class OfflineTests
     End Sub
 
     <Fact>
+    Public Sub NewAnsweredDigitalWithTheFocusInADialToOpenRowLaysTheWindowOutForVX2()
+        Ui.Run(Sub()
+                   Dim Form As ElleRa.mainForm = Ui.Form
+                   Ui.NewList(DialogResult.No)
+                   Form.TabControl1.SelectedTab = Form.dialToOpenTabPage
+                   Form.openNameTextBox3.Focus()
+                   Application.DoEvents()
+                   Assert.True(Form.openNameTextBox3.Focused)
+                   Ui.NewList(DialogResult.Yes)
+                   Assert.False(Form.TabControl1.TabPages.Contains(Form.dialToOpenTabPage))
+                   Form.TabControl1.SelectedTab = Form.callSetupTabPage
+                   Assert.Equal({"0", "9"}, {Form.IDTextBox0.Text, Form.IDTextBox9.Text})
+                   Assert.True(Form.aptNoTextBox0.Visible)
+                   Ui.NewList(DialogResult.No)
+                   Assert.True(Form.TabControl1.TabPages.Contains(Form.dialToOpenTabPage))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DigitalPanelSortsApartmentsByNumberAndByName()
         Ui.Run(Sub()
                    Dim Form As ElleRa.mainForm = Ui.Form
