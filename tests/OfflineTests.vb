@@ -159,6 +159,8 @@ Public Class OfflineTests
                    Form.TabControl1.SelectedTab = Form.callSetupTabPage
                    Assert.Equal({"0", "9"}, {Form.IDTextBox0.Text, Form.IDTextBox9.Text})
                    Assert.True(Form.aptNoTextBox0.Visible)
+                   ' Back on MAIN, whose buttons the later tests press.
+                   Form.TabControl1.SelectedTab = Form.mainTabPage
                    Ui.NewList(DialogResult.No)
                    Assert.True(Form.TabControl1.TabPages.Contains(Form.dialToOpenTabPage))
                End Sub)
