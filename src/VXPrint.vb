@@ -40,6 +40,12 @@ Public Class VXPrint
     ''' pages.
     ''' </summary>
     Private DTONext As Boolean
+    ''' <summary>
+    ''' TempAptIndex and DTONext as each page of the last full pass began, by page number. A
+    ''' printed range starts from those of its From page.
+    ''' </summary>
+    Private PageStartIndex As New Dictionary(Of Integer, Integer)
+    Private PageStartDTONext As New Dictionary(Of Integer, Boolean)
 
     ''' <summary>
     ''' DeviceType "VX2" selects the VX2 layout. Any other value gets the other layout, which ends
@@ -108,6 +114,10 @@ Public Class VXPrint
         Dim PageSetup As Boolean = False
         Dim AptDataSkip As New Dictionary(Of Rectangle, Integer)
         Dim ThisApartmentIndex As Integer = fPageNumber
+        If (APrintRangeFrom = 0 And APrintRangeTo = 0) Then
+            PageStartIndex(fPageNumber) = TempAptIndex
+            PageStartDTONext(fPageNumber) = DTONext
+        End If
         ' Page 1 draws the logo, title, settings grid and the start of the table. Every later page
         ' draws only a table, which carries on from TempAptIndex.
         Select Case ThisApartmentIndex
@@ -142,6 +152,8 @@ Public Class VXPrint
                     e.Graphics.DrawImage(MyImage, e.MarginBounds.Left, e.MarginBounds.Top, Convert.ToSingle(MyImageWidth), Convert.ToSingle(MyImageHeight))
                 Catch ex As Exception
                 End Try
+                ' Each read of the resource made this bitmap for this page alone.
+                MyImage.Dispose()
                 ' The title starts 50 units right of the logo's scaled width.
                 e.Graphics.DrawString(RM.GetString("FenmenexGSMIntercom", culture), heading1Font, Brushes.Black, e.MarginBounds.Left + MyImageWidth + 50, e.MarginBounds.Top)
 
@@ -808,6 +820,8 @@ Public Class VXPrint
                 fPageNumber = fPageNumber + 1
 
         End Select
+        ' A chosen range ends with its To page.
+        If APrintRangeTo <> 0 And fPageNumber > APrintRangeTo Then e.HasMorePages = False
         'if printing is to a page there then before quitting update the control buttons
         If (APrintRangeFrom = 0 And APrintRangeTo = 0) Then
             ' Last page of a full pass. fPageNumber has been raised after every page, so the page
@@ -831,6 +845,11 @@ Public Class VXPrint
                 PrintPreviewControl1.StartPage = fPageNumber - 1
             End If
         End If
+        ' The fonts and pen were made for this page alone.
+        For Each PageFont As Drawing.Font In {fontType, UnderLineFont, italicFont, smallFont, smallBoldFont, smallerFont, smallerBoldFont, smallestFont, smallestBoldFont, heading1Font}
+            PageFont.Dispose()
+        Next
+        MyPen.Dispose()
 
     End Sub
 
@@ -878,8 +897,10 @@ Public Class VXPrint
                     APrintRangeTo = TotalPrintPages
                 End If
                 ' fPageNumber decides which layout the first PrintPage call of this print draws,
-                ' and the number shown in its footer.
+                ' and the number shown in its footer; the table carries on where that page began.
                 fPageNumber = APrintRangeFrom
+                TempAptIndex = PageStartIndex(APrintRangeFrom)
+                DTONext = PageStartDTONext(APrintRangeFrom)
             Else
                 ' All pages: PrintPage runs from page 1, as in the preview pass.
                 APrintRangeFrom = 0
@@ -891,22 +912,25 @@ Public Class VXPrint
             aPrintDocument.PrinterSettings.PrinterName = APrintDialog.PrinterSettings.PrinterName
             aPrintDocument.PrinterSettings.Copies = APrintDialog.PrinterSettings.Copies
             aPrintDocument.PrinterSettings.Collate = APrintDialog.PrinterSettings.Collate
-            ' Print() runs PrintPage for each page before returning. Any exception it raises is
-            ' dropped, and the state below is reset either way.
+            ' Print() runs PrintPage for each page before returning. An exception it raises is
+            ' shown, and the state below is reset either way.
             ' Mono's preview leaves its own controller on the document, which would preview again.
             aPrintDocument.PrintController = New PrintControllerWithStatusDialog(New StandardPrintController())
             Try
                 aPrintDocument.Print()
             Catch ex As Exception
+                MessageBox.Show(ex.Message, RM.GetString("LaError", culture))
             End Try
 
         End If
-        ' Back to the no-range state at page 1, so a later pass starts from the beginning and
-        ' PrintPage again updates the page label.
+        ' Back to the no-range state with no table pending, so a later pass starts from the
+        ' beginning and PrintPage again updates the page label. fPageNumber is again the page the
+        ' preview shows: the one it stayed on, or page 1 after a full print.
         APrintRangeFrom = 0
         APrintRangeTo = 0
-        fPageNumber = 1
-        BuPageDown.Enabled = False
+        TempAptIndex = 0
+        fPageNumber = PrintPreviewControl1.StartPage + 1
+        BuPageDown.Enabled = fPageNumber > 1
     End Sub
 
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click

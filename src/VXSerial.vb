@@ -193,6 +193,8 @@ Public Class VXSerial
                         mainForm.updateView()
                 End Select
             End If
+            ' No unit answered on this port: it is closed again for other programs.
+            If Not fOnline Then mainForm.VXSerialPort.Close()
         Catch ex As Exception
             ' A failure to open or write closes the port. Close errors are ignored so the scan can
             ' go on to the next port.
@@ -565,12 +567,16 @@ Public Class VXSerial
             End If
 
         Catch ex As Exception
+            mainForm.serialTimer.Enabled = False
             MessageBox.Show("Connection lost to the GSM module, please disconnect and reconnect")
             Return False
         Finally
             ' This runs on every exit path and drops any bytes after the one read, so the next
-            ' command starts with an empty input buffer.
-            mainForm.VXSerialPort.DiscardInBuffer()
+            ' command starts with an empty input buffer. A port that has gone away has none.
+            Try
+                mainForm.VXSerialPort.DiscardInBuffer()
+            Catch exe As Exception
+            End Try
         End Try
     End Function
 

@@ -688,7 +688,7 @@ Partial Public Class mainForm
 
             exitloop = numberDataEnteredException(CurrentLine)
             If exitloop = True Then
-                ErrorText = RM.GetString("DivertNoError", culture)
+                ErrorText = RM.GetString("AccessCodeError", culture)
                 ErrorText = ErrorText.Replace("????", CurrentLine)
                 ErrorText = ErrorText.Replace("xxxx", (y + 1).ToString)
                 MessageBox.Show(ErrorText)

@@ -224,6 +224,61 @@ Public Class OfflineTests
     End Sub
 
     <Fact>
+    Public Sub PrintingAPageRangePrintsJustThosePagesAndCancelKeepsThePreviewPage()
+        Ui.Run(Sub()
+                   Dim Form As ElleRa.mainForm = Ui.Form
+                   Ui.NewList(DialogResult.Yes)
+                   ' 80 apartments fill three pages.
+                   For ID As Integer = 0 To 79
+                       List.UpdateListLine(ID.ToString.PadRight(4) & ("0201" & ID.ToString("000")).PadRight(32) & Mid(List(ID + 50), 37), ID + 50)
+                   Next
+                   Form.updateView()
+                   Dim Preview As ElleRa.VXPrint = Nothing
+                   Dim Choice As String = ""
+                   Dim Pages As New List(Of String)
+                   Dim FullEnds As New List(Of Integer)
+                   Dim RangeEnds As New List(Of Integer)
+                   Dim Ends As List(Of Integer) = FullEnds
+                   Dim Hidden = Function(Owner As Object, Name As String) Owner.GetType().GetField(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Owner)
+                   Using New Dialogs(DialogResult.OK,
+                                     Sub(Box)
+                                         If Preview IsNot Nothing Then
+                                             ' The print dialog, answered as a user does (All is answered OK).
+                                             If Choice = "Cancel" Then CType(Hidden(Preview.APrintDialog, "cancel_button"), Button).PerformClick()
+                                             If Choice = "2 to 2" Then
+                                                 CType(Hidden(Preview.APrintDialog, "radio_pages"), RadioButton).Checked = True
+                                                 CType(Hidden(Preview.APrintDialog, "txtFrom"), TextBox).Text = "2"
+                                                 CType(Hidden(Preview.APrintDialog, "txtTo"), TextBox).Text = "2"
+                                                 CType(Hidden(Preview.APrintDialog, "accept_button"), Button).PerformClick()
+                                             End If
+                                             Exit Sub
+                                         End If
+                                         Preview = CType(Box, ElleRa.VXPrint)
+                                         Ui.Wait(5000, Function() Preview.LaPageNo.Text <> "1 of 1")
+                                         ' Where the table stands after each printed page.
+                                         AddHandler Preview.aPrintDocument.PrintPage, Sub() Ends.Add(CInt(Hidden(Preview, "TempAptIndex")))
+                                         Preview.BuPageUp.PerformClick()
+                                         Choice = "Cancel"
+                                         Preview.TSBPrint.PerformClick()
+                                         Preview.BuPageUp.PerformClick()
+                                         Pages.Add(Preview.LaPageNo.Text)
+                                         Choice = "All"
+                                         Preview.TSBPrint.PerformClick()
+                                         Pages.Add(Preview.LaPageNo.Text)
+                                         Ends = RangeEnds
+                                         Choice = "2 to 2"
+                                         Preview.TSBPrint.PerformClick()
+                                     End Sub)
+                       Form.PrintMenuItem.PerformClick()
+                   End Using
+                   Assert.Equal({"3 of 3", "1 of 3"}, Pages)
+                   Assert.Equal(3, FullEnds.Count)
+                   ' Page 2 alone, ending where the full print's page 2 ended.
+                   Assert.Equal({FullEnds(1)}, RangeEnds)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EnglishRelabelsTheWindowAndAboutShowsTheVersion()
         Ui.Run(Sub()
                    Dim Form As ElleRa.mainForm = Ui.Form

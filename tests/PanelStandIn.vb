@@ -38,6 +38,11 @@ Public NotInheritable Class PanelStandIn
         End Get
     End Property
 
+    ''' <summary>Stops the panel where it is: the line stays open, and nothing answers.</summary>
+    Public Sub Pause()
+        Process.Start("kill", "-STOP " & Panel.Id).WaitForExit()
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         If Not Panel.HasExited Then Panel.Kill()
         Panel.WaitForExit()

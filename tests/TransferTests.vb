@@ -137,6 +137,22 @@ Public Class TransferTests
                        Assert.Contains("Unable to download", Boxes.Texts(1))
                    End Using
                    Assert.True(Form.DataMenuItem.Enabled)
+                   ' The port goes away while the upload waits for the (paused) panel's acknowledgement.
+                   Using Panel As New PanelStandIn("VX1"), Unplug As New Timer With {.Interval = 500}
+                       Detect()
+                       Panel.Pause()
+                       AddHandler Unplug.Tick, Sub()
+                                                   Unplug.Stop()
+                                                   Form.VXSerialPort.Close()
+                                               End Sub
+                       Using Boxes As New Dialogs()
+                           Unplug.Start()
+                           Form.UploadCallsMenuItem.PerformClick()
+                           Assert.Contains("Connection lost", Boxes.Texts(0))
+                           Assert.Equal("Uploading calls failed", Boxes.Texts(1).Trim())
+                       End Using
+                   End Using
+                   Assert.False(Form.serialTimer.Enabled)
                End Sub)
     End Sub
 

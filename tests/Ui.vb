@@ -107,14 +107,15 @@ Public NotInheritable Class Dialogs
     Implements IDisposable
 
     Public ReadOnly Texts As New List(Of String)
-    Private ReadOnly Handled As New HashSet(Of Form)
+    Private ReadOnly Handled As HashSet(Of Form)
     Private ReadOnly Clock As New System.Windows.Forms.Timer With {.Interval = 300}
     Private ReadOnly Choice As DialogResult
     Private ReadOnly Inspect As Action(Of Form)
 
-    Public Sub New(Optional ByVal Choice As DialogResult = DialogResult.OK, Optional ByVal Inspect As Action(Of Form) = Nothing)
+    Public Sub New(Optional ByVal Choice As DialogResult = DialogResult.OK, Optional ByVal Inspect As Action(Of Form) = Nothing, Optional ByVal Handled As HashSet(Of Form) = Nothing)
         Me.Choice = Choice
         Me.Inspect = Inspect
+        Me.Handled = If(Handled, New HashSet(Of Form))
         AddHandler Clock.Tick, AddressOf Answer
         Clock.Start()
     End Sub
@@ -125,14 +126,22 @@ Public NotInheritable Class Dialogs
             Texts.Add(String.Join(" ", From Found In Box.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
                                        Where Found.FieldType Is GetType(String) Select CStr(Found.GetValue(Box))))
             If Inspect IsNot Nothing Then
-                ' A timer does not tick again inside its own Tick, so a second one answers the
-                ' boxes that the inspection opens.
-                Using Nested As New Dialogs(Choice)
+                ' Mono keeps the last answer of a form shown again; cleared, any answer after the
+                ' inspection is the inspection's own.
+                Box.DialogResult = DialogResult.None
+                ' A timer does not tick again inside its own Tick, so a second one, with the same
+                ' inspection, answers the boxes that the inspection opens.
+                Using Nested As New Dialogs(Choice, Inspect, Handled)
                     Inspect(Box)
                     Texts.AddRange(Nested.Texts)
                 End Using
             End If
-            If TypeOf Box Is ElleRa.PanelTypeDialog Then
+            ' Once answered, a box is answered again when it is shown again (a PrintDialog keeps
+            ' its form).
+            Handled.Remove(Box)
+            If Inspect IsNot Nothing AndAlso Box.DialogResult <> DialogResult.None Then
+                ' The inspection has answered it itself.
+            ElseIf TypeOf Box Is ElleRa.PanelTypeDialog Then
                 Dim TypeBox As ElleRa.PanelTypeDialog = CType(Box, ElleRa.PanelTypeDialog)
                 Select Case Choice
                     Case DialogResult.Yes : TypeBox.OK_Button.PerformClick()
