@@ -239,24 +239,23 @@ Public Class OfflineTests
                    Dim FullEnds As New List(Of Integer)
                    Dim RangeEnds As New List(Of Integer)
                    Dim Ends As List(Of Integer) = FullEnds
-                   Dim Hidden = Function(Owner As Object, Name As String) Owner.GetType().GetField(Name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Owner)
                    Using New Dialogs(DialogResult.OK,
                                      Sub(Box)
                                          If Preview IsNot Nothing Then
                                              ' The print dialog, answered as a user does (All is answered OK).
-                                             If Choice = "Cancel" Then CType(Hidden(Preview.APrintDialog, "cancel_button"), Button).PerformClick()
+                                             If Choice = "Cancel" Then Ui.Hidden(Of Button)(Preview.APrintDialog, "cancel_button").PerformClick()
                                              If Choice = "2 to 2" Then
-                                                 CType(Hidden(Preview.APrintDialog, "radio_pages"), RadioButton).Checked = True
-                                                 CType(Hidden(Preview.APrintDialog, "txtFrom"), TextBox).Text = "2"
-                                                 CType(Hidden(Preview.APrintDialog, "txtTo"), TextBox).Text = "2"
-                                                 CType(Hidden(Preview.APrintDialog, "accept_button"), Button).PerformClick()
+                                                 Ui.Hidden(Of RadioButton)(Preview.APrintDialog, "radio_pages").Checked = True
+                                                 Ui.Hidden(Of TextBox)(Preview.APrintDialog, "txtFrom").Text = "2"
+                                                 Ui.Hidden(Of TextBox)(Preview.APrintDialog, "txtTo").Text = "2"
+                                                 Ui.Hidden(Of Button)(Preview.APrintDialog, "accept_button").PerformClick()
                                              End If
                                              Exit Sub
                                          End If
                                          Preview = CType(Box, ElleRa.VXPrint)
                                          Ui.Wait(5000, Function() Preview.LaPageNo.Text <> "1 of 1")
                                          ' Where the table stands after each printed page.
-                                         AddHandler Preview.aPrintDocument.PrintPage, Sub() Ends.Add(CInt(Hidden(Preview, "TempAptIndex")))
+                                         AddHandler Preview.aPrintDocument.PrintPage, Sub() Ends.Add(Ui.Hidden(Of Integer)(Preview, "TempAptIndex"))
                                          Preview.BuPageUp.PerformClick()
                                          Choice = "Cancel"
                                          Preview.TSBPrint.PerformClick()

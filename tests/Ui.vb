@@ -69,7 +69,12 @@ Public NotInheritable Class Ui
 
     ''' <summary>A private field of the main form, such as its data list fVXDatFiles.</summary>
     Public Shared Function Hidden(Of T)(ByVal Name As String) As T
-        Return CType(GetType(ElleRa.mainForm).GetField(Name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Form), T)
+        Return Hidden(Of T)(Form, Name)
+    End Function
+
+    ''' <summary>A private field of another object, such as a PrintDialog's buttons.</summary>
+    Public Shared Function Hidden(Of T)(ByVal Owner As Object, ByVal Name As String) As T
+        Return CType(Owner.GetType().GetField(Name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Owner), T)
     End Function
 
     ''' <summary>Raises a control's event the way Windows Forms does (OnLeave, OnKeyDown, OnScroll, OnClick...).</summary>
@@ -139,9 +144,9 @@ Public NotInheritable Class Dialogs
             ' Once answered, a box is answered again when it is shown again (a PrintDialog keeps
             ' its form).
             Handled.Remove(Box)
-            If Inspect IsNot Nothing AndAlso Box.DialogResult <> DialogResult.None Then
-                ' The inspection has answered it itself.
-            ElseIf TypeOf Box Is ElleRa.PanelTypeDialog Then
+            ' A box that the inspection has answered itself keeps that answer.
+            If Inspect IsNot Nothing AndAlso Box.DialogResult <> DialogResult.None Then Continue For
+            If TypeOf Box Is ElleRa.PanelTypeDialog Then
                 Dim TypeBox As ElleRa.PanelTypeDialog = CType(Box, ElleRa.PanelTypeDialog)
                 Select Case Choice
                     Case DialogResult.Yes : TypeBox.OK_Button.PerformClick()
