@@ -188,13 +188,13 @@ Partial Public Class mainForm
         Dim datstring As String
         Dim datbase As Integer = 50
 
-        Dim UsernameArray(999) As String
-        Dim flatnoarray(999) As String
-        Dim telenoarray(999) As String
-        Dim accesscodearray(999) As String
-        Dim repeatarray(999) As String
-        Dim deletearray(999) As String
-        Dim DivertArray(999) As String
+        Dim TeleNoArray(999) As String
+        Dim AptNoArray(999) As String
+        Dim NameArray(999) As String
+        Dim DivertNoArray(999) As String
+        Dim AccessCodeArray(999) As String
+        Dim OpenIDArray(999) As String
+        Dim TBArray(999) As String
 
         Dim swapstrings As String
 
@@ -211,13 +211,13 @@ Partial Public Class mainForm
                 ' example, the 6-character field starting at 69 ends at 74, so the next field
                 ' starts at 75.
                 AnswerNoArray(i) = Mid(datstring, 1, 4)
-                UsernameArray(i) = Mid(datstring, 5, 32)
-                accesscodearray(i) = Mid(datstring, 37, 32)
-                flatnoarray(i) = Mid(datstring, 69, 6)
-                telenoarray(i) = Mid(datstring, 75, 16)
-                repeatarray(i) = Mid(datstring, 91, 6)
-                deletearray(i) = Mid(datstring, 97, 1)
-                DivertArray(i) = Mid(datstring, 98, 1)
+                TeleNoArray(i) = Mid(datstring, 5, 32)
+                DivertNoArray(i) = Mid(datstring, 37, 32)
+                AptNoArray(i) = Mid(datstring, 69, 6)
+                NameArray(i) = Mid(datstring, 75, 16)
+                AccessCodeArray(i) = Mid(datstring, 91, 6)
+                OpenIDArray(i) = Mid(datstring, 97, 1)
+                TBArray(i) = Mid(datstring, 98, 1)
             Next
 
 
@@ -225,8 +225,8 @@ Partial Public Class mainForm
                 ' Blank fields get placeholders so empty entries sort after filled ones. "}" is
                 ' above digits and upper-case letters in character order, and 999999 is the
                 ' largest 6-digit number.
-                If Trim(telenoarray(i)) = "" Then telenoarray(i) = "}}}}}}}}}}}}}}}}"
-                If Trim(flatnoarray(i)) = "" Then flatnoarray(i) = "999999"
+                If Trim(NameArray(i)) = "" Then NameArray(i) = "}}}}}}}}}}}}}}}}"
+                If Trim(AptNoArray(i)) = "" Then AptNoArray(i) = "999999"
             Next
 
             ' Exchange sort over all 1000 slots, about 500,000 comparisons. Every swap moves all
@@ -235,67 +235,67 @@ Partial Public Class mainForm
             For i = 0 To 998
                 For j = i To 999
                     If SortType = "USERNAME" Then
-                        If UCase(telenoarray(i)) > UCase(telenoarray(j)) Then
-                            swapstrings = telenoarray(j)
-                            telenoarray(j) = telenoarray(i)
-                            telenoarray(i) = swapstrings
+                        If UCase(NameArray(i)) > UCase(NameArray(j)) Then
+                            swapstrings = NameArray(j)
+                            NameArray(j) = NameArray(i)
+                            NameArray(i) = swapstrings
 
-                            swapstrings = UsernameArray(j)
-                            UsernameArray(j) = UsernameArray(i)
-                            UsernameArray(i) = swapstrings
+                            swapstrings = TeleNoArray(j)
+                            TeleNoArray(j) = TeleNoArray(i)
+                            TeleNoArray(i) = swapstrings
 
-                            swapstrings = accesscodearray(j)
-                            accesscodearray(j) = accesscodearray(i)
-                            accesscodearray(i) = swapstrings
+                            swapstrings = DivertNoArray(j)
+                            DivertNoArray(j) = DivertNoArray(i)
+                            DivertNoArray(i) = swapstrings
 
-                            swapstrings = flatnoarray(j)
-                            flatnoarray(j) = flatnoarray(i)
-                            flatnoarray(i) = swapstrings
+                            swapstrings = AptNoArray(j)
+                            AptNoArray(j) = AptNoArray(i)
+                            AptNoArray(i) = swapstrings
 
-                            swapstrings = repeatarray(j)
-                            repeatarray(j) = repeatarray(i)
-                            repeatarray(i) = swapstrings
+                            swapstrings = AccessCodeArray(j)
+                            AccessCodeArray(j) = AccessCodeArray(i)
+                            AccessCodeArray(i) = swapstrings
 
-                            swapstrings = deletearray(j)
-                            deletearray(j) = deletearray(i)
-                            deletearray(i) = swapstrings
+                            swapstrings = OpenIDArray(j)
+                            OpenIDArray(j) = OpenIDArray(i)
+                            OpenIDArray(i) = swapstrings
 
-                            swapstrings = DivertArray(j)
-                            DivertArray(j) = DivertArray(i)
-                            DivertArray(i) = swapstrings
+                            swapstrings = TBArray(j)
+                            TBArray(j) = TBArray(i)
+                            TBArray(i) = swapstrings
                         End If
                     ElseIf SortType = "FLATNUMBER" Then
                         ' CInt throws on an apartment field that isn't numeric. That jumps to the
                         ' Catch before the write-back loop, so fVXDatFiles is left unsorted and
                         ' unchanged.
-                        If CInt(flatnoarray(i)) > CInt(flatnoarray(j)) Then
-                            swapstrings = telenoarray(j)
-                            telenoarray(j) = telenoarray(i)
-                            telenoarray(i) = swapstrings
+                        If CInt(AptNoArray(i)) > CInt(AptNoArray(j)) Then
+                            swapstrings = NameArray(j)
+                            NameArray(j) = NameArray(i)
+                            NameArray(i) = swapstrings
 
-                            swapstrings = UsernameArray(j)
-                            UsernameArray(j) = UsernameArray(i)
-                            UsernameArray(i) = swapstrings
+                            swapstrings = TeleNoArray(j)
+                            TeleNoArray(j) = TeleNoArray(i)
+                            TeleNoArray(i) = swapstrings
 
-                            swapstrings = accesscodearray(j)
-                            accesscodearray(j) = accesscodearray(i)
-                            accesscodearray(i) = swapstrings
+                            swapstrings = DivertNoArray(j)
+                            DivertNoArray(j) = DivertNoArray(i)
+                            DivertNoArray(i) = swapstrings
 
-                            swapstrings = flatnoarray(j)
-                            flatnoarray(j) = flatnoarray(i)
-                            flatnoarray(i) = swapstrings
+                            swapstrings = AptNoArray(j)
+                            AptNoArray(j) = AptNoArray(i)
+                            AptNoArray(i) = swapstrings
 
-                            swapstrings = repeatarray(j)
-                            repeatarray(j) = repeatarray(i)
-                            repeatarray(i) = swapstrings
+                            swapstrings = AccessCodeArray(j)
+                            AccessCodeArray(j) = AccessCodeArray(i)
+                            AccessCodeArray(i) = swapstrings
 
-                            swapstrings = deletearray(j)
-                            deletearray(j) = deletearray(i)
-                            deletearray(i) = swapstrings
+                            swapstrings = OpenIDArray(j)
+                            OpenIDArray(j) = OpenIDArray(i)
+                            OpenIDArray(i) = swapstrings
 
-                            swapstrings = DivertArray(j)
-                            DivertArray(j) = DivertArray(i)
-                            DivertArray(i) = swapstrings
+                            swapstrings = TBArray(j)
+                            TBArray(j) = TBArray(i)
+                            TBArray(i) = swapstrings
                         End If
                     End If
                 Next
@@ -305,8 +305,8 @@ Partial Public Class mainForm
             For i = 0 To 999
                 ' The placeholders are turned back into exactly 16 and 6 spaces so the rebuilt
                 ' record keeps its width.
-                If telenoarray(i) = "}}}}}}}}}}}}}}}}" Then telenoarray(i) = "                "
-                If flatnoarray(i) = "999999" Then flatnoarray(i) = "      "
+                If NameArray(i) = "}}}}}}}}}}}}}}}}" Then NameArray(i) = "                "
+                If AptNoArray(i) = "999999" Then AptNoArray(i) = "      "
             Next
 
 
@@ -314,7 +314,7 @@ Partial Public Class mainForm
                 ' Rebuilds each 98-character record from the field widths 4 + 32 + 32 + 6 + 16 + 6
                 ' + 1 + 1. These widths must match the Mid offsets in the split loop or every
                 ' later field shifts.
-                datstring = AnswerNoArray(i) & UsernameArray(i) & accesscodearray(i) & flatnoarray(i) & telenoarray(i) & repeatarray(i) & deletearray(i) & DivertArray(i)
+                datstring = AnswerNoArray(i) & TeleNoArray(i) & DivertNoArray(i) & AptNoArray(i) & NameArray(i) & AccessCodeArray(i) & OpenIDArray(i) & TBArray(i)
                 fVXDatFiles.UpdateListLine(datstring, i + datbase)
             Next
 
