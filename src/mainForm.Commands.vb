@@ -168,16 +168,8 @@ Partial Public Class mainForm
 
     Private Sub StartToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartToolStripMenuItem.Click
 
-        Dim bRetrieveOnly As Boolean
-        Dim bUploadAndReset As Boolean
-        Dim bUploadButKeepRemote As Boolean
-
-        bRetrieveOnly = False
-        bUploadAndReset = True
-        bUploadButKeepRemote = False
-
         ' Selects upload with reset, with no retrieve and without keeping remote settings.
-        UploadWhat(bRetrieveOnly, bUploadAndReset, bUploadButKeepRemote)
+        UploadWhat(bRetrieveOnly:=False, bUploadAndReset:=True, bUploadButKeepRemote:=False)
 
     End Sub
 
@@ -336,24 +328,22 @@ Partial Public Class mainForm
     End Sub
 
     Private Sub ByApartmentNoMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ByApartmentNoMenuItem.Click
-        Dim SortMode As String = "FLATNUMBER"
         ' Runs before the sort reads fVXDatFiles.
         updatedatList()
         updateView()
 
         'Sort and update list
-        SortListings(SortMode)
+        SortListings("FLATNUMBER")
 
     End Sub
 
     Private Sub ByNameMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ByNameMenuItem.Click
-        Dim SortMode As String = "USERNAME" 'sortmode variables to try to minimise confusion
         ' Runs before the sort reads fVXDatFiles.
         updatedatList()
         updateView()
 
         'Sort and update list
-        SortListings(SortMode)
+        SortListings("USERNAME")
 
     End Sub
 
