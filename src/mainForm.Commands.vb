@@ -5,7 +5,7 @@ Imports Microsoft.VisualBasic.PowerPacks
 Partial Public Class mainForm
     Inherits System.Windows.Forms.Form
 
-#Region " Select Box "
+#Region " Balance and firmware requests "
 
     Private Sub BalanceButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BalanceButton.Click
 
@@ -70,7 +70,7 @@ Partial Public Class mainForm
 
 #End Region
 
-#Region " Call Setup "
+#Region " Reply timer, signal request and link check "
 
     Private Sub updateTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles updateTimer.Tick
 

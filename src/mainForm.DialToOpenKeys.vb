@@ -2,7 +2,7 @@ Partial Public Class mainForm
     Inherits System.Windows.Forms.Form
 
 
-#Region "Key down goto .SelectionStart = .Text.Length"
+#Region " Dial to open keys "
 
     ''' <summary>
     ''' Shared Up/Down handler for all twenty dial-to-open boxes, ten rows of name and phone number
@@ -10,7 +10,7 @@ Partial Public Class mainForm
     ''' Past the bottom or top row the scroll bar moves instead and focus stays put. All other keys
     ''' are ignored.
     ''' </summary>
-    Private Sub TBAptNo0_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles openTeleNoTextBox0.KeyDown, openTeleNoTextBox1.KeyDown, openTeleNoTextBox2.KeyDown, openTeleNoTextBox3.KeyDown, openTeleNoTextBox4.KeyDown, openTeleNoTextBox5.KeyDown, openTeleNoTextBox6.KeyDown, openTeleNoTextBox7.KeyDown, openTeleNoTextBox8.KeyDown, openTeleNoTextBox9.KeyDown, openNameTextBox0.KeyDown, openNameTextBox1.KeyDown, openNameTextBox2.KeyDown, openNameTextBox3.KeyDown, openNameTextBox4.KeyDown, openNameTextBox5.KeyDown, openNameTextBox6.KeyDown, openNameTextBox7.KeyDown, openNameTextBox8.KeyDown, openNameTextBox9.KeyDown
+    Private Sub openTeleNoTextBox0_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles openTeleNoTextBox0.KeyDown, openTeleNoTextBox1.KeyDown, openTeleNoTextBox2.KeyDown, openTeleNoTextBox3.KeyDown, openTeleNoTextBox4.KeyDown, openTeleNoTextBox5.KeyDown, openTeleNoTextBox6.KeyDown, openTeleNoTextBox7.KeyDown, openTeleNoTextBox8.KeyDown, openTeleNoTextBox9.KeyDown, openNameTextBox0.KeyDown, openNameTextBox1.KeyDown, openNameTextBox2.KeyDown, openNameTextBox3.KeyDown, openNameTextBox4.KeyDown, openNameTextBox5.KeyDown, openNameTextBox6.KeyDown, openNameTextBox7.KeyDown, openNameTextBox8.KeyDown, openNameTextBox9.KeyDown
 
 
 
