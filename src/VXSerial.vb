@@ -43,7 +43,7 @@ Public Class VXSerial
     Public ReadOnly Property GetTeleAsString() As String
         Get
             ' This decodes the whole receive buffer, skipping byte 0.
-            Return DecryptTeleNo(fReceivedBytes)
+            Return DecodeTeleNo(fReceivedBytes)
         End Get
     End Property
 
@@ -207,10 +207,10 @@ Public Class VXSerial
         End Try
     End Sub
     ''' <summary>
-    ''' Decrypt a telephone number using the encrypted bytes, usually from byte 2 to 5 (telephone numbers are 8 digits strings
+    ''' Decode a telephone number from its encoded bytes, usually from byte 2 to 5 (telephone numbers are 8 digits strings
     ''' </summary>
     ''' <returns>telephone number</returns>
-    Public Function DecryptTeleNo(ByVal encryptedTele As List(Of Byte)) As String
+    Public Function DecodeTeleNo(ByVal encodedTele As List(Of Byte)) As String
         Dim Tele As String = ""
         Dim i As Integer
         Dim EndOfTele As Boolean = False
@@ -219,21 +219,21 @@ Public Class VXSerial
         ' nibble first, and a C nibble in either half ends the number. For example, after byte 0
         ' the bytes 18, 52, 92 (hex 12, 34, 5C) give "12345", and 192 (hex C0) ends the number
         ' with no digit from that byte.
-        Do While Not EndOfTele And i <= encryptedTele.Count - 1
+        Do While Not EndOfTele And i <= encodedTele.Count - 1
             ' Hex of the decimal text gives the hex of the byte value, so a length of 1 means a
             ' value below 16, whose high nibble is 0.
-            If Hex(encryptedTele(i).ToString).Length = 1 Then
+            If Hex(encodedTele(i).ToString).Length = 1 Then
                 Tele = Tele & "0"
-                If Hex((encryptedTele(i)).ToString) <> "C" Then
-                    Tele = Tele & encryptedTele(i).ToString
+                If Hex((encodedTele(i)).ToString) <> "C" Then
+                    Tele = Tele & encodedTele(i).ToString
                 Else
                     EndOfTele = True
                 End If
             Else
-                If Hex((encryptedTele(i)).ToString).Substring(0, 1) <> "C" Then
-                    Tele = Tele & Hex((encryptedTele(i)).ToString).Substring(0, 1)
-                    If Hex((encryptedTele(i)).ToString).Substring(1, 1) <> "C" Then
-                        Tele = Tele & Hex((encryptedTele(i)).ToString).Substring(1, 1)
+                If Hex((encodedTele(i)).ToString).Substring(0, 1) <> "C" Then
+                    Tele = Tele & Hex((encodedTele(i)).ToString).Substring(0, 1)
+                    If Hex((encodedTele(i)).ToString).Substring(1, 1) <> "C" Then
+                        Tele = Tele & Hex((encodedTele(i)).ToString).Substring(1, 1)
                     Else
                         EndOfTele = True
                     End If
@@ -255,7 +255,7 @@ Public Class VXSerial
         Dim i As Integer
         Dim EndOfTele As Boolean = False
         i = 1
-        ' As in DecryptTeleNo, byte 0 is skipped. Characters come from indexes 1 to MaxLength and
+        ' As in DecodeTeleNo, byte 0 is skipped. Characters come from indexes 1 to MaxLength and
         ' stop at the first 192, the padding byte that StringToBytes writes.
         Do While Not EndOfTele And i <= BytesToConvert.Count - 1 And i <= MaxLength
             If BytesToConvert(i) <> 192 Then
@@ -271,50 +271,50 @@ Public Class VXSerial
     ''' <summary>
     ''' Encode a telephone number as bytes holding two digits each, terminated by a C nibble or the byte 192
     ''' </summary>
-    Public Function EncryptTeleNo(ByVal decryptedTele As String) As List(Of Byte)
+    Public Function EncodeTeleNo(ByVal decodedTele As String) As List(Of Byte)
         Dim nibbleCount As Boolean = False
-        Dim encryptedValue As Integer = 0
+        Dim encodedValue As Integer = 0
         Dim currentDigit As Integer = 0
-        Dim encryptedTele As New List(Of Byte)
+        Dim encodedTele As New List(Of Byte)
         Try
             ' Each character must be a digit, because the Substring result is converted to Integer
             ' and a non-numeric character throws into the Catch below.
-            For i As Integer = 0 To decryptedTele.Length - 1
-                currentDigit = decryptedTele.Substring(i, 1)
+            For i As Integer = 0 To decodedTele.Length - 1
+                currentDigit = decodedTele.Substring(i, 1)
                 ' Even positions set the high nibble (digit times 16), and odd positions add the
                 ' low nibble and emit the byte.
                 If nibbleCount = True Then
-                    encryptedValue = encryptedValue + currentDigit
-                    encryptedTele.Add(encryptedValue)
+                    encodedValue = encodedValue + currentDigit
+                    encodedTele.Add(encodedValue)
                 Else
                     Select Case currentDigit
                         Case 0
-                            encryptedValue = 0
+                            encodedValue = 0
                         Case 1
-                            encryptedValue = 16
+                            encodedValue = 16
                         Case 2
-                            encryptedValue = 32
+                            encodedValue = 32
                         Case 3
-                            encryptedValue = 48
+                            encodedValue = 48
                         Case 4
-                            encryptedValue = 64
+                            encodedValue = 64
                         Case 5
-                            encryptedValue = 80
+                            encodedValue = 80
                         Case 6
-                            encryptedValue = 96
+                            encodedValue = 96
                         Case 7
-                            encryptedValue = 112
+                            encodedValue = 112
                         Case 8
-                            encryptedValue = 128
+                            encodedValue = 128
                         Case 9
-                            encryptedValue = 144
+                            encodedValue = 144
                     End Select
                 End If
                 nibbleCount = Not nibbleCount
             Next
         Catch ex As Exception
-            encryptedTele.Clear()
-            encryptedTele.Add(192)
+            encodedTele.Clear()
+            encodedTele.Add(192)
             MsgBox("A corrupt number was found as has been deleted")
         End Try
 
@@ -322,12 +322,12 @@ Public Class VXSerial
         ' An even count gets a separate 192 (hex C0) terminator. "12345" gives 18, 52, 92; "1234"
         ' gives 18, 52, 192; an empty string gives just 192.
         If nibbleCount = True Then
-            encryptedValue = encryptedValue + 12
-            encryptedTele.Add(encryptedValue)
+            encodedValue = encodedValue + 12
+            encodedTele.Add(encodedValue)
         Else
-            encryptedTele.Add(192)
+            encodedTele.Add(192)
         End If
-        Return encryptedTele
+        Return encodedTele
     End Function
 
 

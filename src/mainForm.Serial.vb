@@ -184,7 +184,7 @@ Partial Public Class mainForm
 
     ' Reads a record at Location back; returns Nothing when the panel does not answer and throws
     ' when a reply's checksum is wrong. Byte 0 of the list is the reply header, as
-    ' DecryptTeleNo and BytesToString expect.
+    ' DecodeTeleNo and BytesToString expect.
     Private Function ReadMemory(ByVal Location As Integer, ByVal RecSize As Integer) As List(Of Byte)
         Dim Data As New List(Of Byte)
         Data.Add(Asc("R"))
@@ -236,7 +236,7 @@ Partial Public Class mainForm
         For LineNo As Integer = 0 To 31
             Value = RTrim(fVXDatFiles(LineNo))
             If LineNo = 11 Then
-                If Not WriteMemory(LineNo, SettingSize, FitBytes(fVXSerial.EncryptTeleNo(Value), SettingSize)) Then Return False
+                If Not WriteMemory(LineNo, SettingSize, FitBytes(fVXSerial.EncodeTeleNo(Value), SettingSize)) Then Return False
             Else
                 If Not WriteMemory(LineNo, SettingSize, FitBytes(fVXSerial.StringToBytes(Value, SettingSize), SettingSize)) Then Return False
             End If
@@ -250,8 +250,8 @@ Partial Public Class mainForm
         ShowProgress(If(fVXSerial.DeviceType = "VX2", "UploadingAPT", "UploadingCallSettings"), (LastID - FirstID + 1) * CallSize() \ 16)
         For ID As Integer = FirstID To LastID
             CurrentLine = fVXDatFiles(ID + CallLineOffset())
-            Record = FitBytes(fVXSerial.EncryptTeleNo(Trim(Mid(CurrentLine, 5, 32))), 16)
-            Record.AddRange(FitBytes(fVXSerial.EncryptTeleNo(Trim(Mid(CurrentLine, 37, 32))), 16))
+            Record = FitBytes(fVXSerial.EncodeTeleNo(Trim(Mid(CurrentLine, 5, 32))), 16)
+            Record.AddRange(FitBytes(fVXSerial.EncodeTeleNo(Trim(Mid(CurrentLine, 37, 32))), 16))
             If fVXSerial.DeviceType = "VX2" Then
                 ' Apartment number, name, access code, dial-to-open flag and time band.
                 Record.AddRange(fVXSerial.StringToBytes(Trim(Mid(CurrentLine, 69, 6)), 6))
@@ -268,7 +268,7 @@ Partial Public Class mainForm
     Private Function UploadDTOs() As Boolean
         ShowProgress("UploadingDTO", 250)
         For ID As Integer = 1 To 250
-            If Not WriteMemory(ID + DTOLocation, DTOSize, FitBytes(fVXSerial.EncryptTeleNo(Trim(Mid(fVXDatFiles(ID + 549), 5, 32))), DTOSize)) Then Return False
+            If Not WriteMemory(ID + DTOLocation, DTOSize, FitBytes(fVXSerial.EncodeTeleNo(Trim(Mid(fVXDatFiles(ID + 549), 5, 32))), DTOSize)) Then Return False
         Next
         Return True
     End Function
@@ -281,7 +281,7 @@ Partial Public Class mainForm
             Data = ReadMemory(LineNo, SettingSize)
             If Data Is Nothing Then Return False
             If LineNo = 11 Then
-                Value = fVXSerial.DecryptTeleNo(Data)
+                Value = fVXSerial.DecodeTeleNo(Data)
             Else
                 Value = fVXSerial.BytesToString(Data, SettingSize)
             End If
@@ -299,7 +299,7 @@ Partial Public Class mainForm
             Data = ReadMemory(CallLocation(ID), CallSize())
             If Data Is Nothing Then Return False
             CurrentLine = fVXDatFiles(ID + CallLineOffset())
-            NewLine = ID.ToString.PadRight(4) & fVXSerial.DecryptTeleNo(Field(Data, 0, 16)).PadRight(32) & fVXSerial.DecryptTeleNo(Field(Data, 16, 16)).PadRight(32)
+            NewLine = ID.ToString.PadRight(4) & fVXSerial.DecodeTeleNo(Field(Data, 0, 16)).PadRight(32) & fVXSerial.DecodeTeleNo(Field(Data, 16, 16)).PadRight(32)
             If fVXSerial.DeviceType = "VX2" Then
                 NewLine = NewLine & fVXSerial.BytesToString(Field(Data, 32, 6), 6).PadRight(6) & fVXSerial.BytesToString(Field(Data, 38, 16), 16).PadRight(16) &
                           fVXSerial.BytesToString(Field(Data, 54, 6), 6).PadRight(6) & fVXSerial.BytesToString(Field(Data, 60, 2), 2)
@@ -317,7 +317,7 @@ Partial Public Class mainForm
         For ID As Integer = 1 To 250
             Data = ReadMemory(ID + DTOLocation, DTOSize)
             If Data Is Nothing Then Return False
-            fVXDatFiles.UpdateListLine(ID.ToString.PadRight(4) & fVXSerial.DecryptTeleNo(Data).PadRight(32) & Mid(fVXDatFiles(ID + 549), 37, 16).PadRight(16), ID + 549)
+            fVXDatFiles.UpdateListLine(ID.ToString.PadRight(4) & fVXSerial.DecodeTeleNo(Data).PadRight(32) & Mid(fVXDatFiles(ID + 549), 37, 16).PadRight(16), ID + 549)
         Next
         Return True
     End Function
