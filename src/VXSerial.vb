@@ -3,7 +3,6 @@
 ''' command frames. All port I/O goes through mainForm.VXSerialPort.
 ''' </summary>
 Public Class VXSerial
-    Private fSerialFail As String
     Private fOnline As Boolean = False
     Private fListPorts As New List(Of String)
     Private fStatus As String = ""
@@ -80,9 +79,8 @@ Public Class VXSerial
     ''' Updates the list of received bytes with the newest serial byte received
     ''' </summary>
     Public Function AddSerialRec(ByVal newByteRec As Byte) As Boolean
-        Dim isOk As Boolean = False
         fReceivedBytes.Add(newByteRec)
-        Return isOk
+        Return False
     End Function
 
     ''' <summary>
@@ -220,20 +218,19 @@ Public Class VXSerial
         ' the bytes 18, 52, 92 (hex 12, 34, 5C) give "12345", and 192 (hex C0) ends the number
         ' with no digit from that byte.
         Do While Not EndOfTele And i <= encodedTele.Count - 1
-            ' Hex of the decimal text gives the hex of the byte value, so a length of 1 means a
-            ' value below 16, whose high nibble is 0.
-            If Hex(encodedTele(i).ToString).Length = 1 Then
+            ' A hex length of 1 means a value below 16, whose high nibble is 0.
+            If Hex(encodedTele(i)).Length = 1 Then
                 Tele = Tele & "0"
-                If Hex((encodedTele(i)).ToString) <> "C" Then
+                If Hex(encodedTele(i)) <> "C" Then
                     Tele = Tele & encodedTele(i).ToString
                 Else
                     EndOfTele = True
                 End If
             Else
-                If Hex((encodedTele(i)).ToString).Substring(0, 1) <> "C" Then
-                    Tele = Tele & Hex((encodedTele(i)).ToString).Substring(0, 1)
-                    If Hex((encodedTele(i)).ToString).Substring(1, 1) <> "C" Then
-                        Tele = Tele & Hex((encodedTele(i)).ToString).Substring(1, 1)
+                If Hex(encodedTele(i)).Substring(0, 1) <> "C" Then
+                    Tele = Tele & Hex(encodedTele(i)).Substring(0, 1)
+                    If Hex(encodedTele(i)).Substring(1, 1) <> "C" Then
+                        Tele = Tele & Hex(encodedTele(i)).Substring(1, 1)
                     Else
                         EndOfTele = True
                     End If
@@ -372,8 +369,7 @@ Public Class VXSerial
         Else
             shex = Microsoft.VisualBasic.Right(shex, 2)
         End If
-        Dim lbyte As Byte = ConvertHexToDec(Microsoft.VisualBasic.Mid(shex, 1, 1), Microsoft.VisualBasic.Mid(shex, 2, 1))
-        Return lbyte
+        Return ConvertHexToDec(Microsoft.VisualBasic.Mid(shex, 1, 1), Microsoft.VisualBasic.Mid(shex, 2, 1))
     End Function
 
     ''' <summary>
@@ -383,7 +379,6 @@ Public Class VXSerial
     Public Function CheckChecksum() As Boolean
         Dim recChecksum As Byte
         Dim existingBytes(19) As Byte
-        Dim bCount As Integer = fReceivedBytes.Count
         ' At least 20 bytes must have been received, otherwise indexing throws. Byte 19 is the
         ' sender's checksum over bytes 0 to 18.
         Dim confirmChecksum As Byte = fReceivedBytes(19)
@@ -530,15 +525,7 @@ Public Class VXSerial
         End Try
         ' The 50 ms pause runs even after a failed write, before the caller waits for an
         ' acknowledgement.
-        If fDeviceType = "VX1" Then
-            System.Threading.Thread.Sleep(50)
-        Else
-            If fDeviceType = "VX3" Then
-                System.Threading.Thread.Sleep(50)
-            Else
-                System.Threading.Thread.Sleep(50)
-            End If
-        End If
+        System.Threading.Thread.Sleep(50)
         Return RetVal
     End Function
 
