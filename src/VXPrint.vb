@@ -26,7 +26,6 @@ Public Class VXPrint
     ''' </summary>
     Private APrintRangeFrom As Integer = 0
     Private APrintRangeTo As Integer = 0
-    Private fPageNumberTemp As Integer
     ''' <summary>
     ''' TempAptIndex is the table loop index where the next page must carry on. 0 means no table
     ''' rows are pending. A real resume index is always at least 1, because it is stored as the loop
@@ -110,17 +109,14 @@ Public Class VXPrint
         Dim heading1Font As New Drawing.Font("Monospac821 BT", 16, FontStyle.Bold)
         Dim Aline As String
         Dim MyPen As New Pen(Brushes.DarkGray, 1)
-        Dim TotalPages As Integer = 0
-        Dim PageSetup As Boolean = False
-        Dim AptDataSkip As New Dictionary(Of Rectangle, Integer)
-        Dim ThisApartmentIndex As Integer = fPageNumber
+        Dim ResumeIndex As Integer = 0
         If (APrintRangeFrom = 0 And APrintRangeTo = 0) Then
             PageStartIndex(fPageNumber) = TempAptIndex
             PageStartDTONext(fPageNumber) = DTONext
         End If
         ' Page 1 draws the logo, title, settings grid and the start of the table. Every later page
         ' draws only a table, which carries on from TempAptIndex.
-        Select Case ThisApartmentIndex
+        Select Case fPageNumber
             Case 1
 
                 Dim MyImage As Bitmap
@@ -512,7 +508,7 @@ Public Class VXPrint
                     e.Graphics.DrawString(mainForm.MicNumericUpDown.Value.ToString(), smallerFont, Brushes.Black, QuarterSizeScreen + 10, StartLine + 105)
 
                     e.Graphics.DrawString(mainForm.autoDialNumericUpDown.Value.ToString(), smallerFont, Brushes.Black, QuarterSizeScreen + 10, StartLine + 125)
-                    e.Graphics.DrawString(mainForm.balanceCheckTextBox.Text.ToString, smallerFont, Brushes.Black, QuarterSizeScreen + 10, StartLine + 145)
+                    e.Graphics.DrawString(mainForm.balanceCheckTextBox.Text, smallerFont, Brushes.Black, QuarterSizeScreen + 10, StartLine + 145)
                     e.Graphics.DrawString(mainForm.auxModeComboBox.Text, smallerFont, Brushes.Black, QuarterSizeScreen + 10, StartLine + 165)
                     e.Graphics.DrawString(mainForm.aux2MessageTextBox.Text, smallerFont, Brushes.Black, QuarterSizeScreen + 10, StartLine + 185)
                     e.Graphics.DrawString(mainForm.masterNumberTextBox.Text, smallerFont, Brushes.Black, sp2QuarterSizeScreen + 10, StartLine + 5)
@@ -661,14 +657,13 @@ Public Class VXPrint
                     e.Graphics.DrawString(RM.GetString("TB", culture), smallerBoldFont, Brushes.Black, e.MarginBounds.Left + (Colstep * 15) + 5, StartLine + 5)
                     StartLine = StartLine + 20
 
-                    ' TotalPages is reused here as the index to resume from, not as a page count.
                     ' TempAptIndex is cleared first, so it stays 0 if the loop reaches its end,
                     ' and that 0 is what ends the table.
-                    TotalPages = TempAptIndex
+                    ResumeIndex = TempAptIndex
                     TempAptIndex = 0
-                    ' Continues from entry 50 + TotalPages up to entry 1049, the same index range
+                    ' Continues from entry 50 + ResumeIndex up to entry 1049, the same index range
                     ' as page 1.
-                    For PPInfilLoopCount As Integer = TotalPages To 999
+                    For PPInfilLoopCount As Integer = ResumeIndex To 999
                         Aline = fVXDatFiles(PPInfilLoopCount + 50)
                         'only print apartment line if 
                         If (Trim(Mid(Aline, 5, 32)) <> "") Or (Trim(Mid(Aline, 37, 32)) <> "") Then
@@ -720,9 +715,9 @@ Public Class VXPrint
 
                         ' Resume index for the non-VX2 button table, within the same index range
                         ' as page 1 (up to 99).
-                        TotalPages = TempAptIndex
+                        ResumeIndex = TempAptIndex
                         TempAptIndex = 0
-                        For PPInfilLoopCount As Integer = TotalPages To 99
+                        For PPInfilLoopCount As Integer = ResumeIndex To 99
                             Aline = fVXDatFiles(PPInfilLoopCount)
                             'only print apartment line if 
                             If (Trim(Mid(Aline, 5, 32)) <> "") Or (Trim(Mid(Aline, 37, 32)) <> "") Then
@@ -763,16 +758,16 @@ Public Class VXPrint
                         e.Graphics.DrawString(RM.GetString("Name", culture), smallerBoldFont, Brushes.Black, e.MarginBounds.Left + (Colstep * 3) + 5, StartLine + 5)
                         StartLine = StartLine + 20
 
-                        TotalPages = TempAptIndex
+                        ResumeIndex = TempAptIndex
                         TempAptIndex = 0
                         ' TempAptIndex 0 is the start-of-table signal here, but this loop's first
                         ' index is 1, so 0 is raised to 1.
-                        If TotalPages < 1 Then TotalPages = 1
+                        If ResumeIndex < 1 Then ResumeIndex = 1
                         ' Reads entries 550 to 799 of fVXDatFiles (loop index plus 549) unless the
                         ' page fills first. The name here is the 16 characters from position 37,
                         ' but a row is kept whenever any of the 32 characters from position 37 is
                         ' non-blank.
-                        For PPInfilLoopCount As Integer = TotalPages To 250
+                        For PPInfilLoopCount As Integer = ResumeIndex To 250
                             Aline = fVXDatFiles(PPInfilLoopCount + 549)
                             'only print apartment line if 
                             If (Trim(Mid(Aline, 5, 32)) <> "") Or (Trim(Mid(Aline, 37, 32)) <> "") Then
@@ -880,7 +875,6 @@ Public Class VXPrint
     ''' becomes TotalPrintPages. For example, 2 to 9 with 3 pages becomes 2 to 3.
     ''' </summary>
     Private Sub TSBPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSBPrint.Click
-        fPageNumberTemp = fPageNumber
         APrintDialog.PrinterSettings.FromPage = 1
         APrintDialog.PrinterSettings.ToPage = TotalPrintPages
         If (APrintDialog.ShowDialog() = Windows.Forms.DialogResult.OK) Then
