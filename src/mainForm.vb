@@ -14,9 +14,6 @@ Imports System.Resources
 Partial Public Class mainForm
     Inherits System.Windows.Forms.Form
 
-#Region "References"
-#End Region
-
 #Region "Information Variables"
     'checks for incoming data
 
@@ -25,17 +22,6 @@ Partial Public Class mainForm
     ''' This is an Integer counter, not a Timer component, and it starts at 0.
     ''' </summary>
     Dim RetrieveTimeout As Integer 'timer used in check balance waiting for data
-
-
-    'time on/off
-
-#End Region
-
-#Region "other Declarations"
-    ''' <summary>
-    ''' Nothing until a tab is assigned to it.
-    ''' </summary>
-    Dim StoredTab As TabPage 'stores tab when do a balance or get firmware version function has finished.
 
 #End Region
 
@@ -724,11 +710,6 @@ Partial Public Class mainForm
             strLength = CurrentLine.Length
             strLength = 6 - strLength
             str = str & CurrentLine & Space(strLength) 'was 7 changed to 6
-
-            '----------------------- Update ID access code etc here------------------------
-
-            strLength = CurrentLine.Length
-            strLength = 1 - strLength
 
             If OpenIDCheck(y).Checked = True Then
                 str = str & "1"
