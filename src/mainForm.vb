@@ -308,12 +308,12 @@ Partial Public Class mainForm
         Dim CurrentLine As String = ""
 
         Dim strLength As Integer = 0
-        Dim exitloop As Boolean = False
-        Dim strLengthOffset As Integer = 0
+        Dim NonDigits As Boolean = False
+        Dim LineOffset As Integer = 0
         Dim y As Integer = 0 'temp number
         Dim CurrentLineNo As Integer = 0
         Dim ErrorText As String = ""
-        exitloop = False
+        NonDigits = False
 
 
         CurrentLine = callTimeNumericUpDown.Value  'update CALL TIME
@@ -365,8 +365,8 @@ Partial Public Class mainForm
         fVXDatFiles.UpdateListLine(str, CurrentLineNo)
 
         CurrentLine = masterCodeTextBox.Text
-        exitloop = numberDataEnteredException(CurrentLine)
-        If exitloop = True Then
+        NonDigits = numberDataEnteredException(CurrentLine)
+        If NonDigits = True Then
             ErrorText = RM.GetString("MasterCodeError", culture)
             ErrorText = ErrorText.Replace("????", CurrentLine)
 
@@ -374,7 +374,7 @@ Partial Public Class mainForm
             ' A master code with any non-digit is replaced by "1111" instead of being saved as
             ' typed. An empty code passes the check and is written blank.
             CurrentLine = "1111"
-            exitloop = False
+            NonDigits = False
         End If
 
         strLength = CurrentLine.Length
@@ -401,15 +401,15 @@ Partial Public Class mainForm
 
 
         CurrentLine = masterNumberTextBox.Text
-        exitloop = numberDataEnteredException(CurrentLine)
-        If exitloop = True Then
+        NonDigits = numberDataEnteredException(CurrentLine)
+        If NonDigits = True Then
             ErrorText = RM.GetString("MasterTeleError", culture)
             ErrorText = ErrorText.Replace("????", CurrentLine)
 
             MessageBox.Show(ErrorText)
             ' A master number with non-digits is saved blank; the user only gets the message.
             CurrentLine = ""
-            exitloop = False
+            NonDigits = False
         End If
 
         strLength = CurrentLine.Length
@@ -628,9 +628,9 @@ Partial Public Class mainForm
         ' This offset decides where apartment lines start, so it must match the device type being
         ' written.
         If fVXSerial.DeviceType = "VX2" Then
-            strLengthOffset = 50
+            LineOffset = 50
         Else
-            strLengthOffset = 49
+            LineOffset = 49
         End If
 
         ' Field widths in the apartment record are fixed. A value longer than its width (ID 4,
@@ -639,14 +639,14 @@ Partial Public Class mainForm
             CurrentLine = IDTextBox(y).Text
             strLength = CurrentLine.Length
             strLength = 4 - strLength
-            CurrentLineNo = CInt(CurrentLine) + strLengthOffset
+            CurrentLineNo = CInt(CurrentLine) + LineOffset
             str = str & CurrentLine & Space(strLength)
 
 
             CurrentLine = TeleNoTextBox(y).Text  'update teleno
 
-            exitloop = numberDataEnteredException(CurrentLine)
-            If exitloop = True Then
+            NonDigits = numberDataEnteredException(CurrentLine)
+            If NonDigits = True Then
                 ErrorText = RM.GetString("TeleNoError", culture)
                 ErrorText = ErrorText.Replace("????", CurrentLine)
                 ' "????" is replaced by the rejected text and "xxxx" by the 1-based row number
@@ -656,7 +656,7 @@ Partial Public Class mainForm
                 ' A rejected number is written as an empty field, so the row's other fields are
                 ' still saved.
                 CurrentLine = ""
-                exitloop = False
+                NonDigits = False
             End If
 
             strLength = CurrentLine.Length
@@ -666,14 +666,14 @@ Partial Public Class mainForm
 
             CurrentLine = DivertNoTextBox(y).Text ' update divert no
 
-            exitloop = numberDataEnteredException(CurrentLine)
-            If exitloop = True Then
+            NonDigits = numberDataEnteredException(CurrentLine)
+            If NonDigits = True Then
                 ErrorText = RM.GetString("DivertNoError", culture)
                 ErrorText = ErrorText.Replace("????", CurrentLine)
                 ErrorText = ErrorText.Replace("xxxx", (y + 1).ToString)
                 MessageBox.Show(ErrorText)
                 CurrentLine = ""
-                exitloop = False
+                NonDigits = False
             End If
 
             strLength = CurrentLine.Length
@@ -697,14 +697,14 @@ Partial Public Class mainForm
 
             CurrentLine = AccessCodeTextBox(y).Text
 
-            exitloop = numberDataEnteredException(CurrentLine)
-            If exitloop = True Then
+            NonDigits = numberDataEnteredException(CurrentLine)
+            If NonDigits = True Then
                 ErrorText = RM.GetString("AccessCodeError", culture)
                 ErrorText = ErrorText.Replace("????", CurrentLine)
                 ErrorText = ErrorText.Replace("xxxx", (y + 1).ToString)
                 MessageBox.Show(ErrorText)
                 CurrentLine = ""
-                exitloop = False
+                NonDigits = False
             End If
 
             strLength = CurrentLine.Length
@@ -747,14 +747,14 @@ Partial Public Class mainForm
 
                 CurrentLine = OpenTeleNoTextBox(y).Text
 
-                exitloop = numberDataEnteredException(CurrentLine)
-                If exitloop = True Then
+                NonDigits = numberDataEnteredException(CurrentLine)
+                If NonDigits = True Then
                     ErrorText = RM.GetString("DTONoError", culture)
                     ErrorText = ErrorText.Replace("????", CurrentLine)
                     ErrorText = ErrorText.Replace("xxxx", (y + 1).ToString)
                     MessageBox.Show(ErrorText)
                     CurrentLine = ""
-                    exitloop = False
+                    NonDigits = False
                 End If
 
                 strLength = CurrentLine.Length
