@@ -29,13 +29,13 @@ Partial Class mainForm
         Me.FromToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ToolStripComboBoxFromRange = New System.Windows.Forms.ToolStripComboBox
         Me.ToToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripComboBoxTooRange = New System.Windows.Forms.ToolStripComboBox
+        Me.ToolStripComboBoxToRange = New System.Windows.Forms.ToolStripComboBox
         Me.StartToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.UploadDialToOpenMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DownloadMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DownloadAllMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DownloadSettingsMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.DownloadCallsMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
+        Me.DownloadCallsMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.DownloadDialToOpensMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SortMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.ByApartmentNoMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -462,15 +462,15 @@ Partial Class mainForm
         '
         'ToToolStripMenuItem
         '
-        Me.ToToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripComboBoxTooRange})
+        Me.ToToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripComboBoxToRange})
         Me.ToToolStripMenuItem.Name = "ToToolStripMenuItem"
         Me.ToToolStripMenuItem.Size = New System.Drawing.Size(102, 22)
         Me.ToToolStripMenuItem.Text = "To"
         '
-        'ToolStripComboBoxTooRange
+        'ToolStripComboBoxToRange
         '
-        Me.ToolStripComboBoxTooRange.Name = "ToolStripComboBoxTooRange"
-        Me.ToolStripComboBoxTooRange.Size = New System.Drawing.Size(121, 23)
+        Me.ToolStripComboBoxToRange.Name = "ToolStripComboBoxToRange"
+        Me.ToolStripComboBoxToRange.Size = New System.Drawing.Size(121, 23)
         '
         'StartToolStripMenuItem
         '
@@ -486,7 +486,7 @@ Partial Class mainForm
         '
         'DownloadMenuItem
         '
-        Me.DownloadMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DownloadAllMenuItem, Me.DownloadSettingsMenuItem, Me.DownloadCallsMenuItem1, Me.DownloadDialToOpensMenuItem})
+        Me.DownloadMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DownloadAllMenuItem, Me.DownloadSettingsMenuItem, Me.DownloadCallsMenuItem, Me.DownloadDialToOpensMenuItem})
         Me.DownloadMenuItem.Name = "DownloadMenuItem"
         Me.DownloadMenuItem.Size = New System.Drawing.Size(128, 22)
         Me.DownloadMenuItem.Text = "Download"
@@ -503,11 +503,11 @@ Partial Class mainForm
         Me.DownloadSettingsMenuItem.Size = New System.Drawing.Size(205, 22)
         Me.DownloadSettingsMenuItem.Text = "Download Settings"
         '
-        'DownloadCallsMenuItem1
+        'DownloadCallsMenuItem
         '
-        Me.DownloadCallsMenuItem1.Name = "DownloadCallsMenuItem1"
-        Me.DownloadCallsMenuItem1.Size = New System.Drawing.Size(205, 22)
-        Me.DownloadCallsMenuItem1.Text = "Download Calls"
+        Me.DownloadCallsMenuItem.Name = "DownloadCallsMenuItem"
+        Me.DownloadCallsMenuItem.Size = New System.Drawing.Size(205, 22)
+        Me.DownloadCallsMenuItem.Text = "Download Calls"
         '
         'DownloadDialToOpensMenuItem
         '
@@ -3530,7 +3530,7 @@ Partial Class mainForm
     Friend WithEvents DownloadMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DownloadAllMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DownloadSettingsMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DownloadCallsMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DownloadCallsMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DownloadDialToOpensMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FileMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -3604,7 +3604,7 @@ Partial Class mainForm
     Friend WithEvents ToToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripComboBoxFromRange As System.Windows.Forms.ToolStripComboBox
-    Friend WithEvents ToolStripComboBoxTooRange As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripComboBoxToRange As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents SortMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ByApartmentNoMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ByNameMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -403,14 +403,14 @@ Partial Public Class mainForm
             MessageBox.Show(RM.GetString("EnterRangeFrom", culture))
             Exit Sub
         End If
-        If ToolStripComboBoxTooRange.SelectedIndex < 0 Then
+        If ToolStripComboBoxToRange.SelectedIndex < 0 Then
             MessageBox.Show(RM.GetString("EnterRangeTo", culture))
             Exit Sub
         End If
         Dim FirstID As Integer = CInt(ToolStripComboBoxFromRange.Text)
-        Dim LastID As Integer = CInt(ToolStripComboBoxTooRange.Text)
+        Dim LastID As Integer = CInt(ToolStripComboBoxToRange.Text)
         If FirstID > LastID Then
-            FirstID = CInt(ToolStripComboBoxTooRange.Text)
+            FirstID = CInt(ToolStripComboBoxToRange.Text)
             LastID = CInt(ToolStripComboBoxFromRange.Text)
         End If
 
@@ -450,7 +450,7 @@ Partial Public Class mainForm
         Download(True, False, False)
     End Sub
 
-    Private Sub DownloadCallsMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DownloadCallsMenuItem1.Click
+    Private Sub DownloadCallsMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DownloadCallsMenuItem.Click
         Download(False, True, False)
     End Sub
 

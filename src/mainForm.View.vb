@@ -210,10 +210,10 @@ Partial Public Class mainForm
         Next
 
         ToolStripComboBoxFromRange.Items.Clear()
-        ToolStripComboBoxTooRange.Items.Clear()
+        ToolStripComboBoxToRange.Items.Clear()
         For ID As Integer = callSetupVScrollBar.Minimum To callSetupVScrollBar.Maximum
             ToolStripComboBoxFromRange.Items.Add(ID.ToString)
-            ToolStripComboBoxTooRange.Items.Add(ID.ToString)
+            ToolStripComboBoxToRange.Items.Add(ID.ToString)
         Next
     End Sub
 
@@ -232,7 +232,7 @@ Partial Public Class mainForm
             {UploadCallsMenuItem, "mnuUploadCalls"}, {UploadCallInRangeToolStripMenuItem, "mnuUploadCallsRange"},
             {FromToolStripMenuItem, "mnuFrom"}, {ToToolStripMenuItem, "mnuTo"}, {StartToolStripMenuItem, "mnuStart"},
             {UploadDialToOpenMenuItem, "mnuUploadDTO"}, {DownloadMenuItem, "mnuDownload"}, {DownloadAllMenuItem, "mnuDownloadAll"},
-            {DownloadSettingsMenuItem, "mnuDownloadSettings"}, {DownloadCallsMenuItem1, "mnuDownloadCalls"},
+            {DownloadSettingsMenuItem, "mnuDownloadSettings"}, {DownloadCallsMenuItem, "mnuDownloadCalls"},
             {DownloadDialToOpensMenuItem, "mnuDownloadDTO"}, {SortMenuItem, "mnuSort"}, {ByApartmentNoMenuItem, "mnuByAptNo"},
             {ByNameMenuItem, "mnuByName"}, {LanguageToolStripMenuItem, "Language"}, {EnglishToolStripMenuItem, "English"},
             {AboutToolStripMenuItem, "mnuAbout"}, {mainTabPage, "Main"}, {settingsTabPage, "Settings"},

@@ -49,7 +49,7 @@ Public Class TransferTests
                        Assert.Equal("Upload complete", Form.infoToolStripStatusLabel.Text)
                        Ui.NewList(DialogResult.None)
                        Form.DownloadSettingsMenuItem.PerformClick()
-                       Form.DownloadCallsMenuItem1.PerformClick()
+                       Form.DownloadCallsMenuItem.PerformClick()
                        Form.DownloadDialToOpensMenuItem.PerformClick()
                        Assert.Equal("Download complete", Form.infoToolStripStatusLabel.Text)
                        AssertData(Form)
@@ -97,7 +97,7 @@ Public Class TransferTests
                            Assert.Contains("first call", Boxes.Texts.Single())
                        End Using
                        Form.ToolStripComboBoxFromRange.SelectedItem = "3"
-                       Form.ToolStripComboBoxTooRange.SelectedItem = "1"
+                       Form.ToolStripComboBoxToRange.SelectedItem = "1"
                        Form.StartToolStripMenuItem.PerformClick()
                        Assert.Equal("Upload complete", Form.infoToolStripStatusLabel.Text)
                        ' Apartments 1 to 3, 64 bytes each from 1024 + 16 * 64, then the restart.
