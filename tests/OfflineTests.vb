@@ -1,6 +1,6 @@
 Imports System.Windows.Forms
 
-''' <summary>The jobs that need no panel, run through the main form as a user runs them.</summary>
+''' <summary>What the program does with no panel, run through the main form as a user does it.</summary>
 Public Class OfflineTests
 
     Private Shared ReadOnly Property List As ElleRa.VXdatFiles

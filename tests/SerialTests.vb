@@ -1,7 +1,7 @@
 Imports System.Drawing
 Imports System.Windows.Forms
 
-''' <summary>The serial jobs, run by the program's own code against the panel stand-in over a pty.</summary>
+''' <summary>The serial link, run by the program's own code against the panel stand-in over a pty.</summary>
 Public Class SerialTests
 
     Private Shared Sub Detect(Optional ByVal Choice As DialogResult = DialogResult.OK)
