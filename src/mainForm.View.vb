@@ -309,11 +309,11 @@ Partial Public Class mainForm
 
         If fVXSerial.DeviceType = "VX2" Then
             For ID = 0 To 999
-                fVXDatFiles.UpdateListLine(ID.ToString.PadRight(4) & Space(92) & "20", ID + 50)
+                fVXDatFiles.UpdateListLine(ID.ToString.PadRight(4) & Space(92) & "20", ID + CallLineOffset())
             Next
         Else
             For ID = 1 To 50
-                fVXDatFiles.UpdateListLine(ID.ToString.PadRight(4) & Space(92) & "20", ID + 49)
+                fVXDatFiles.UpdateListLine(ID.ToString.PadRight(4) & Space(92) & "20", ID + CallLineOffset())
             Next
             For ID = 1 To 250
                 fVXDatFiles.UpdateListLine(ID.ToString.PadRight(4) & Space(48), ID + 549)
