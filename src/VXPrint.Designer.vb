@@ -32,7 +32,7 @@ Partial Class VXPrint
         Me.LaPageNo = New System.Windows.Forms.ToolStripLabel()
         Me.BuPageUp = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
+        Me.TSBClose = New System.Windows.Forms.ToolStripButton()
         Me.PrintPreviewControl1 = New System.Windows.Forms.PrintPreviewControl()
         Me.aPrintDocument = New System.Drawing.Printing.PrintDocument()
         Me.APrintDialog = New System.Windows.Forms.PrintDialog()
@@ -41,7 +41,7 @@ Partial Class VXPrint
         '
         'PrintToolStrip
         '
-        Me.PrintToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TSBPrint, Me.ToolStripSeparator1, Me.TSCZoom, Me.ToolStripSeparator2, Me.BuPageDown, Me.LaPageNo, Me.BuPageUp, Me.ToolStripSeparator3, Me.ToolStripButton1})
+        Me.PrintToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TSBPrint, Me.ToolStripSeparator1, Me.TSCZoom, Me.ToolStripSeparator2, Me.BuPageDown, Me.LaPageNo, Me.BuPageUp, Me.ToolStripSeparator3, Me.TSBClose})
         Me.PrintToolStrip.Location = New System.Drawing.Point(0, 0)
         Me.PrintToolStrip.MinimumSize = New System.Drawing.Size(0, 40)
         Me.PrintToolStrip.Name = "PrintToolStrip"
@@ -108,15 +108,15 @@ Partial Class VXPrint
         Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
         Me.ToolStripSeparator3.Size = New System.Drawing.Size(6, 40)
         '
-        'ToolStripButton1
+        'TSBClose
         '
-        Me.ToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripButton1.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(40, 37)
-        Me.ToolStripButton1.Text = "Close"
-        Me.ToolStripButton1.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
+        Me.TSBClose.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.TSBClose.ImageAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.TSBClose.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.TSBClose.Name = "TSBClose"
+        Me.TSBClose.Size = New System.Drawing.Size(40, 37)
+        Me.TSBClose.Text = "Close"
+        Me.TSBClose.TextImageRelation = System.Windows.Forms.TextImageRelation.TextBeforeImage
         '
         'PrintPreviewControl1
         '
@@ -164,7 +164,7 @@ Partial Class VXPrint
     Friend WithEvents PrintPreviewControl1 As System.Windows.Forms.PrintPreviewControl
     Friend WithEvents aPrintDocument As System.Drawing.Printing.PrintDocument
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TSBClose As System.Windows.Forms.ToolStripButton
     Friend WithEvents APrintDialog As System.Windows.Forms.PrintDialog
     Friend WithEvents BuPageUp As System.Windows.Forms.ToolStripButton
     Friend WithEvents LaPageNo As System.Windows.Forms.ToolStripLabel

@@ -91,7 +91,7 @@ Public Class VXPrint
     Private Sub VXPrint_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'set the zoom of the preview on loading before it is passed to the aPrintDocument_PrintPage routine
         PrintPreviewControl1.Zoom = 1
-        ToolStripButton1.Text = RM.GetString("mnuClose", culture)
+        TSBClose.Text = RM.GetString("mnuClose", culture)
     End Sub
 
     Private Sub aPrintDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles aPrintDocument.PrintPage
@@ -927,7 +927,7 @@ Public Class VXPrint
         BuPageDown.Enabled = fPageNumber > 1
     End Sub
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+    Private Sub TSBClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TSBClose.Click
         Me.Close()
     End Sub
 
