@@ -95,6 +95,11 @@ Public Class VXPrint
     End Sub
 
     Private Sub aPrintDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles aPrintDocument.PrintPage
+        ' Mono's printer graphics place text in points but lines in the page unit: print in points, scaled from 1/100 inch.
+        If Type.GetType("Mono.Runtime") IsNot Nothing And Not aPrintDocument.PrintController.IsPreview Then
+            e.Graphics.PageUnit = GraphicsUnit.Point
+            e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
+        End If
         ' If this font family is not installed, the Font constructor falls back to a default
         ' family, and text widths change against the fixed column positions.
         Dim fontType As New Drawing.Font("Monospac821 BT", 10, FontStyle.Regular)
